@@ -1,0 +1,92 @@
+Imports PentaLogix.COMConnect
+Imports System.Collections.ObjectModel
+Imports System.Text
+Imports System
+
+''' <summary>
+''' Starts the CAMMaster tool and checks its window can be brought forward, restarting the program
+''' if not.
+''' </summary>
+Public Class LinkToCAMMaster
+    Private AC As New AccessCAM
+    Private CAM As CAMMaster.ToolClass = Nothing
+
+    ''' <summary>
+    ''' COM calls here take integer flags, 1 for true and 0 for false.
+    ''' </summary>
+    Private IsTrue As Integer = 1
+    Private IsFalse As Integer = 0
+
+    Private intCAMProcessID As Integer = 0
+
+    Private textEncoding As Encoding = Encoding.UTF8
+
+    Private cstrCAMProcesses As New Collection(Of Process)
+
+    ''' <summary>
+    ''' Returns the tool object; when the link check gives back a different process ID, a new
+    ''' AccessCAM and tool replace the first ones.
+    ''' </summary>
+    Friend Function StartCAM() As CAMMaster.ToolClass
+        CAM = New CAMMaster.ToolClass
+        CAM.Minimize(Me.IsFalse)
+
+        Me.intCAMProcessID = CAM.GetProcessID
+        Try
+            ' A separate instance runs the check, so this object's fields are untouched by it.
+            Dim NewTempClass As New LinkToCAMMaster
+
+            'Does the current instance of CAM, respond to Me.IntCAMProcessID
+            If (NewTempClass.LinkUp(intCAMProcessID) <> Me.intCAMProcessID) Then
+                Me.AC = New PentaLogix.COMConnect.AccessCAM
+                Me.CAM = New CAMMaster.ToolClass
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+        Return Me.CAM
+    End Function
+    ''' <summary>
+    ''' AppActivate throws when it cannot find the process; only then is the program killed and
+    ''' restarted.
+    ''' </summary>
+    Friend Function LinkUp(ByVal intDesiredCAMMasterID As Integer) As Integer
+        Dim intReturn As Integer = -1
+
+        Try
+            AppActivate(intDesiredCAMMasterID)
+            Return intDesiredCAMMasterID
+        Catch ex As Exception
+            intReturn = KillCAMMasterAndStartNew(intDesiredCAMMasterID)
+        End Try
+
+        Try
+            AppActivate(intReturn)
+        Catch ex As Exception
+            MessageBox.Show("Unable to link to CAMMaster. Please contact PentaLogix Technical Support")
+        End Try
+
+        Return intReturn
+    End Function
+    Private Function KillCAMMasterAndStartNew(ByVal intCAMID As Integer) As Integer
+        Dim intReturn As Integer = -1
+
+        ' Outside the Try, so an ID with no running process throws out of this method.
+        Dim cm As Process = Process.GetProcessById(intCAMID)
+
+        Try
+            Dim attachedModules As String = cm.MainModule.FileName
+            cm.Kill()
+            ' Restarts from the executable path read before the kill, since it cannot be read once
+            ' the process has exited.
+            System.Diagnostics.Process.Start(attachedModules)
+            intReturn = Process.GetCurrentProcess.Id
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+        Return intReturn
+    End Function
+
+End Class
