@@ -473,6 +473,40 @@ Partial Public Class ComponentCreator
     End Function
 
     ''' <summary>
+    ''' Picks and numbers the pads as Add_RCL_ComponentPins does. For an FPGA / BGA each pad of
+    ''' strLayerType is also named from the grid: pad 1 is the A1 corner, a pad's row is the rank of
+    ''' its distance from pad 1 along Y (along X at 90 and 270 degrees) and its column the rank along
+    ''' the other axis, the labels coming from the selected pin profile.
+    ''' </summary>
+    Private Function Add_IC_ComponentPins(ByVal C As Component, ByVal strLayerType As String) As Component
+        C = Add_RCL_ComponentPins(C, strLayerType)
+        If SU.ICType <> "FPGA_BGA" Then Return C
+
+        Dim cPads As ObjectModel.Collection(Of Pad) = GetPadCollection(C, strLayerType)
+        Dim Pin1 As Pad = GetPadFromComponent(C, strLayerType, "1")
+        Dim blnTurned As Boolean = (C.Orientation = 90 OrElse C.Orientation = 270)
+        Dim dblRowDistances As New List(Of Double)
+        Dim dblColumnDistances As New List(Of Double)
+        For Each P As Pad In cPads
+            Dim dblAlongX As Double = Math.Round(Math.Abs(P.Location_X - Pin1.Location_X), 6)
+            Dim dblAlongY As Double = Math.Round(Math.Abs(P.Location_Y - Pin1.Location_Y), 6)
+            dblRowDistances.Add(If(blnTurned, dblAlongX, dblAlongY))
+            dblColumnDistances.Add(If(blnTurned, dblAlongY, dblAlongX))
+        Next
+        Dim dblRowRanks As List(Of Double) = dblRowDistances.Distinct.OrderBy(Function(d) d).ToList
+        Dim dblColumnRanks As List(Of Double) = dblColumnDistances.Distinct.OrderBy(Function(d) d).ToList
+        Dim astrRowNames() As String = GetFPGARowOrColumnArray(SU.SelectedPinProfile, "Row")
+        Dim astrColumnNames() As String = GetFPGARowOrColumnArray(SU.SelectedPinProfile, "Column")
+
+        For i As Integer = 0 To cPads.Count - 1
+            Dim strRow As String = astrRowNames(dblRowRanks.IndexOf(dblRowDistances(i)))
+            Dim strColumn As String = astrColumnNames(dblColumnRanks.IndexOf(dblColumnDistances(i)))
+            cPads(i).PadName = If(SU.ColumnOrRowFirst = "Column", strColumn & strRow, strRow & strColumn)
+        Next
+        Return C
+    End Function
+
+    ''' <summary>
     ''' The first pad matching both type and number wins. With no match, a new Pad with Status
     ''' "Error" is returned, never Nothing.
     ''' </summary>

@@ -513,7 +513,7 @@ Public Class FootprintColumnIdentify
                         My.Settings.SelectedSeparationCharacter = "Tab"
                         My.Settings.Save()
                     Case "Space"
-                        m_SeparationCharacter = ControlChars.Space
+                        m_SeparationCharacter = " "c
                         My.Settings.SelectedSeparationCharacter = "Space"
                         My.Settings.Save()
                     Case Else
@@ -590,7 +590,7 @@ Public Class FootprintColumnIdentify
                 End If
 
             Case "Space"
-                m_SeparationCharacter = ControlChars.Space
+                m_SeparationCharacter = " "c
                 intSeparationCharacterIndex = Me.cboColumnSeparationCharacter.Items.IndexOf("Space")
                 If intSeparationCharacterIndex <> -1 Then
                     Me.cboColumnSeparationCharacter.SelectedIndex = intSeparationCharacterIndex
@@ -935,7 +935,7 @@ Public Class FootprintColumnIdentify
     Private Function GetMaximumNumberOfConsecutiveSpaces(strStringToParse As String) As Integer
         Dim intMaxConsecutiveSpaces As Integer = 0
         Dim intTempConsecutiveSpaces As Integer = 0
-        Dim strSplit() As String = strStringToParse.Split(ControlChars.Space)
+        Dim strSplit() As String = strStringToParse.Split(" "c)
         For Counter As Integer = 0 To strSplit.GetUpperBound(0)
             If strSplit(Counter).Trim = "" Then
                 intTempConsecutiveSpaces += 1

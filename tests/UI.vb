@@ -1,0 +1,60 @@
+''' <summary>
+''' Drives modal dialogs and message boxes from a WinForms timer: each step waits until the form on
+''' top is of its kind, then acts on it. Message boxes are answered by a button's text and their
+''' captions kept, in order, in Captions.
+''' </summary>
+Friend Class UI
+    Implements IDisposable
+
+    Private ReadOnly Steps As New Queue(Of KeyValuePair(Of String, Action(Of Form)))
+    Private WithEvents Ticker As New Timer With {.Interval = 50}
+    Public ReadOnly Captions As New List(Of String)
+
+    Public Sub New()
+        Ticker.Start()
+    End Sub
+
+    Public ReadOnly Property Pending As Integer
+        Get
+            Return Steps.Count
+        End Get
+    End Property
+
+    Public Function Answer(ByVal strButton As String) As UI
+        Steps.Enqueue(New KeyValuePair(Of String, Action(Of Form))("MessageBoxForm",
+            Sub(f)
+                Captions.Add(f.Text)
+                Click(f, strButton)
+            End Sub))
+        Return Me
+    End Function
+
+    Public Function [When](Of T As Form)(ByVal Act As Action(Of T)) As UI
+        Steps.Enqueue(New KeyValuePair(Of String, Action(Of Form))(GetType(T).Name, Sub(f) Act(DirectCast(f, T))))
+        Return Me
+    End Function
+
+    ''' <summary>
+    ''' Clicks the button with this text anywhere on the form.
+    ''' </summary>
+    Public Shared Sub Click(ByVal ctlParent As Control, ByVal strButton As String)
+        For Each ctl As Control In ctlParent.Controls
+            If TypeOf ctl Is Button AndAlso ctl.Text.Replace("&", "") = strButton Then
+                DirectCast(ctl, Button).PerformClick()
+                Return
+            End If
+            Click(ctl, strButton)
+        Next
+    End Sub
+
+    Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
+        If Steps.Count = 0 OrElse Application.OpenForms.Count = 0 Then Return
+        Dim frmTop As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+        If Not frmTop.Visible OrElse frmTop.GetType.Name <> Steps.Peek.Key Then Return
+        Steps.Dequeue.Value.Invoke(frmTop)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ticker.Dispose()
+    End Sub
+End Class
