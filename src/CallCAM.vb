@@ -458,3 +458,32 @@ Public Class LinkToViewMateProfessionals
         Return intTemp
     End Function
 End Class
+''' <summary>
+''' Links to the CAM program named by its tool's namespace and returns the tool that its LinkTo
+''' class starts, or Nothing for a name with no LinkTo class.
+''' </summary>
+Friend Module CallCAM
+    Friend Function LinkToCallingProgram(ByVal strCallingProgramName As String) As Object
+        Select Case strCallingProgramName
+            Case "CAMMaster"
+                Return New LinkToCAMMaster().StartCAM()
+            Case "CAMMaster64"
+                Return New LinkToCAMMaster64().StartCAM()
+            Case "CAMMasterDesigner"
+                Return New LinkToCAMMasterDesigner().StartCAM()
+            Case "ViewMateBusiness"
+                Return New LinkToViewMateBusiness().StartCAM()
+            Case "ViewMateDeluxe"
+                Return New LinkToViewMateDeluxe().StartCAM()
+            Case "ViewMatePro"
+                Return New LinkToViewMatePRO().StartCAM()
+            Case "ViewMateProfessional"
+                Return New LinkToViewMateProfessionals().StartCAM()
+            Case "ViewMateProfessional64"
+                Return New LinkToViewMateProfessional64().StartCAM()
+            Case Else
+                System.Windows.Forms.MessageBox.Show("Additional cases need to be handled in CallCAM; LinkToCallingProgram", "Alert to Programmer!", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+                Return Nothing
+        End Select
+    End Function
+End Module

@@ -30,6 +30,7 @@ Partial Public Class ComponentCreator
         End Get
         Set(value As String)
             m_CallingProgramName = value
+            m_CAM = LinkToCallingProgram(value)
         End Set
     End Property
 
@@ -637,7 +638,7 @@ Partial Public Class ComponentCreator
         Comp.Footprint = PPRI.FOOTPRINT
 
         ' GetSelectionDimensions gives "minX,minY,maxX,maxY" of the current selection. On a parse
-        ' failure the component comes back with Reference "Error", no size and no pads.
+        ' failure the component comes back with Status "Error", no size and no pads.
         strTemp = CAM.GetSelectionDimensions(IsFalse, IsTrue)
         astrTemp = strTemp.Split(",")
         Try
@@ -647,7 +648,7 @@ Partial Public Class ComponentCreator
             MaxY = CDbl(astrTemp(3).Trim)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
-            Comp.Reference = "Error"
+            Comp.Status = "Error"
             Return Comp
         End Try
         'Round for some reason some values come out like -3.00000073518798

@@ -71,6 +71,7 @@ Public Class MyCAMClasses
         End Get
         Set(Value)
             m_CallingProgramName = Value
+            m_CAM = LinkToCallingProgram(Value)
         End Set
     End Property
 
