@@ -134,12 +134,22 @@ Public Class PickAndPlaceIdentify
 
             Case "btnUseThisLineForHeader"
                 '
-                ' Determine if the columns have been selected for X and Y locations.
-                ' If so, erase everything up to and including the header. This
-                ' includes everything that is in:
+                ' Erase everything above the line on show, which becomes the header,
+                ' line 0. This includes everything that is in:
                 '
                 '   PickAndPlaceContents(0 to (intFirstRowIndex - 1))
                 '
+                For intLine As Integer = 0 To intFirstRowIndex - 1
+                    PickAndPlaceContents.RemoveAt(0)
+                Next
+                intFirstRowIndex = 1
+                PopulateHeaderCollections("Current")
+                strFirstRow = PickAndPlaceContents(intFirstRowIndex)
+                txtRawData.Text = strFirstRow
+                PopulateFirstRowCollections("Current")
+                DrawHeaderAndFirstRowLabels("Current")
+                intSelectedIndex = -1
+                SetLabelColors()
 
             Case "btnUseStoredPickAndPlaceSetup"
                 If cboStoredPickAndPlaceSetups.SelectedIndex = -1 Then Exit Select
@@ -163,8 +173,9 @@ Public Class PickAndPlaceIdentify
                 myPickAndPlaceSetupName.ShowDialog()
                 strPPSName = myPickAndPlaceSetupName.PickAndPlaceSetupName
 
-                ' Name provided; save the pick and place setup.
-                If SavePickAndPlaceSetup(strPPSName) = "OK" Then
+                ' Name provided; save the pick and place setup. A cancelled or empty name saves
+                ' nothing.
+                If strPPSName <> "" AndAlso SavePickAndPlaceSetup(strPPSName) = "OK" Then
                     strMessage = """" & strPPSName & """" & " saved successfully."
                     strCaption = "Pick And Place File Saved"
                     MessageBox.Show(strMessage, strCaption, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -337,6 +348,10 @@ Public Class PickAndPlaceIdentify
 
         End Select
 
+    End Sub
+
+    Private Sub optHeaders_CheckedChanged(sender As Object, ea As EventArgs) Handles optHeaders_Yes.CheckedChanged, optHeaders_No.CheckedChanged
+        m_PPS.HasHeaderRow = optHeaders_Yes.Checked
     End Sub
 
     Private Sub lblHeaderOrFirstRow_Click(sender As Object, ea As EventArgs)
@@ -588,6 +603,7 @@ Public Class PickAndPlaceIdentify
             If cboColumnSeparationCharacter.Items.Contains("Comma") Then
                 cboColumnSeparationCharacter.SelectedItem = "Comma"
             End If
+            If strCurrentOrStored = "Current" Then m_PPS.SeparationCharacter = "Comma"
 
             For Each strHeaderItem As String In cstrHeader_Commas
                 cstrCurrentHeader.Add(strHeaderItem)
@@ -601,6 +617,7 @@ Public Class PickAndPlaceIdentify
             If cboColumnSeparationCharacter.Items.Contains("Space") Then
                 cboColumnSeparationCharacter.SelectedItem = "Space"
             End If
+            If strCurrentOrStored = "Current" Then m_PPS.SeparationCharacter = "Space"
 
             For Each strHeaderItem As String In cstrHeader_Spaces
                 cstrCurrentHeader.Add(strHeaderItem)

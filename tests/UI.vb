@@ -47,12 +47,41 @@ Friend Class UI
         Next
     End Sub
 
-    Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
-        If Steps.Count = 0 OrElse Application.OpenForms.Count = 0 Then Return
-        Dim frmTop As Form = Application.OpenForms(Application.OpenForms.Count - 1)
-        If Not frmTop.Visible OrElse frmTop.GetType.Name <> Steps.Peek.Key Then Return
-        Steps.Dequeue.Value.Invoke(frmTop)
+    ''' <summary>
+    ''' Clicks a label, such as a column drawn on a form, by its name.
+    ''' </summary>
+    Public Shared Sub ClickLabel(ByVal ctlParent As Control, ByVal strName As String)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctlParent.Controls(strName), {EventArgs.Empty})
     End Sub
+
+    ''' <summary>
+    ''' A step runs after the tick, so that the message boxes it opens are answered by later ticks.
+    ''' </summary>
+    Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
+        If blnStarting OrElse Application.OpenForms.Count = 0 Then Return
+        Dim frmTop As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+        If Not frmTop.Visible OrElse Not frmTop.Modal Then Return
+        If Steps.Count = 0 OrElse frmTop.GetType.Name <> Steps.Peek.Key Then
+            ' A modal form that no step answers is closed after five seconds, so that the test
+            ' fails instead of hanging.
+            intWaitingTicks += 1
+            If intWaitingTicks >= 100 Then
+                intWaitingTicks = 0
+                Captions.Add("Unanswered: " & frmTop.Text)
+                frmTop.Close()
+            End If
+            Return
+        End If
+        intWaitingTicks = 0
+        Dim Act As Action(Of Form) = Steps.Dequeue.Value
+        blnStarting = True
+        frmTop.BeginInvoke(Sub()
+                               blnStarting = False
+                               Act(frmTop)
+                           End Sub)
+    End Sub
+    Private blnStarting As Boolean = False
+    Private intWaitingTicks As Integer = 0
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Ticker.Dispose()
