@@ -86,10 +86,11 @@ Partial Public Class SetupFPGA_BGA_Numbering
                 Next
                 If blnProfileFound Then
                     m_FPGA_BGA_PinNumbering.RemoveAt(intArrayElement)
-                    cboFPGA_BGA_PinNameProfile.Items.Remove(strPinProfileName)
                     ' Changing the selection raises SelectedIndexChanged, which reloads the
-                    ' Default labels and disables Delete.
+                    ' Default labels and disables Delete. It comes first, because removing the
+                    ' selected item leaves nothing selected for that handler to read.
                     cboFPGA_BGA_PinNameProfile.SelectedItem = "Default"
+                    cboFPGA_BGA_PinNameProfile.Items.Remove(strPinProfileName)
                 End If
             Case "btnOK"
                 Me.DialogResult = Windows.Forms.DialogResult.OK

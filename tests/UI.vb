@@ -74,6 +74,7 @@ Friend Class UI
         End If
         intWaitingTicks = 0
         Dim Act As Action(Of Form) = Steps.Dequeue.Value
+        If frmTop.GetType.Name <> "MessageBoxForm" AndAlso Not Dialogs.Contains(frmTop) Then Dialogs.Add(frmTop)
         blnStarting = True
         frmTop.BeginInvoke(Sub()
                                blnStarting = False
@@ -83,7 +84,15 @@ Friend Class UI
     Private blnStarting As Boolean = False
     Private intWaitingTicks As Integer = 0
 
+    ''' <summary>
+    ''' Also disposes the dialogs that the steps answered, which the library leaves to the garbage
+    ''' collector: Mono's WinForms hangs when a finalizer disposes a form.
+    ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         Ticker.Dispose()
+        For Each frmDialog As Form In Dialogs
+            frmDialog.Dispose()
+        Next
     End Sub
+    Private ReadOnly Dialogs As New List(Of Form)
 End Class
