@@ -41,75 +41,20 @@ Namespace CAMStandIn
         Private Shared ReadOnly VisibleLayers As New List(Of Integer)
         Private Shared m_Units As String = "inch"
 
-        Public Property CursorX As Double
-            Get
-                Return m_CursorX
-            End Get
-            Set(value As Double)
-                m_CursorX = value
-            End Set
-        End Property
-        Private Shared m_CursorX As Double = 0
-        Public Property CursorY As Double
-            Get
-                Return m_CursorY
-            End Get
-            Set(value As Double)
-                m_CursorY = value
-            End Set
-        End Property
-        Private Shared m_CursorY As Double = 0
-        Public Property CurrentLayer As Integer
-            Get
-                Return m_CurrentLayer
-            End Get
-            Set(value As Integer)
-                m_CurrentLayer = value
-            End Set
-        End Property
-        Private Shared m_CurrentLayer As Integer = 1
+        ' One running program: its cursor, current layer and modes are the same for every tool.
+        Public Shared Property CursorX As Double = 0
+        Public Shared Property CursorY As Double = 0
+        Public Shared Property CurrentLayer As Integer = 1
         ''' <summary>
         ''' 1: selections work on the current layer only; 0: on the visible layers.
         ''' </summary>
-        Public Property OnlyCurrentLayer As Integer
-            Get
-                Return m_OnlyCurrentLayer
-            End Get
-            Set(value As Integer)
-                m_OnlyCurrentLayer = value
-            End Set
-        End Property
-        Private Shared m_OnlyCurrentLayer As Integer = 0
+        Public Shared Property OnlyCurrentLayer As Integer = 0
         ''' <summary>
         ''' Kept and read back; ZoomOnFrame draws nothing.
         ''' </summary>
-        Public Property Frame As String
-            Get
-                Return m_Frame
-            End Get
-            Set(value As String)
-                m_Frame = value
-            End Set
-        End Property
-        Private Shared m_Frame As String = ""
-        Public Property CrosshairDragged As Integer
-            Get
-                Return m_CrosshairDragged
-            End Get
-            Set(value As Integer)
-                m_CrosshairDragged = value
-            End Set
-        End Property
-        Private Shared m_CrosshairDragged As Integer = 0
-        Public Property MessagesMode As String
-            Get
-                Return m_MessagesMode
-            End Get
-            Set(value As String)
-                m_MessagesMode = value
-            End Set
-        End Property
-        Private Shared m_MessagesMode As String = "Interactive"
+        Public Shared Property Frame As String = ""
+        Public Shared Property CrosshairDragged As Integer = 0
+        Public Shared Property MessagesMode As String = "Interactive"
 
         Public Sub New()
             If Layers Is Nothing Then ReadBoard(Environment.GetEnvironmentVariable("CAM_BOARD"))
@@ -173,7 +118,7 @@ Namespace CAMStandIn
         Private Shared Function PadsWithinReach() As List(Of Flash)
             Dim cPads As New List(Of Flash)
             For n As Integer = 1 To Layers.Count
-                If If(m_OnlyCurrentLayer <> 0, n = m_CurrentLayer, VisibleLayers.Contains(n)) Then cPads.AddRange(Layers(n - 1).Flashes)
+                If If(OnlyCurrentLayer <> 0, n = CurrentLayer, VisibleLayers.Contains(n)) Then cPads.AddRange(Layers(n - 1).Flashes)
             Next
             Return cPads
         End Function
@@ -235,12 +180,12 @@ Namespace CAMStandIn
         Public Function SelectClosestAndInfo(ByVal strMode As String) As String
             Dim Closest As Flash = Nothing
             For Each P As Flash In PadsWithinReach()
-                If Closest Is Nothing OrElse (P.X - m_CursorX) ^ 2 + (P.Y - m_CursorY) ^ 2 < (Closest.X - m_CursorX) ^ 2 + (Closest.Y - m_CursorY) ^ 2 Then Closest = P
+                If Closest Is Nothing OrElse (P.X - CursorX) ^ 2 + (P.Y - CursorY) ^ 2 < (Closest.X - CursorX) ^ 2 + (Closest.Y - CursorY) ^ 2 Then Closest = P
             Next
             If Closest Is Nothing Then Return ""
             SelectPads(strMode, {Closest})
-            m_CursorX = Closest.X
-            m_CursorY = Closest.Y
+            CursorX = Closest.X
+            CursorY = Closest.Y
             Return "Flash,D" & Closest.DCode.ToString & "," & Num(Closest.X) & "," & Num(Closest.Y)
         End Function
 
