@@ -3,8 +3,9 @@
 # under xvfb-run when there is no display, with HOME in a fresh temporary folder. The last line is
 # "N passed, N failed".
 set -uo pipefail
-cd "$(dirname "$0")/.."
-if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a -s "-screen 0 1280x1024x24" bash "$0" "$@"; fi
+here=$(cd "$(dirname "$0")" && pwd)
+cd "$here/.."
+if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a -s "-screen 0 1280x1024x24" bash "$here/run.sh" "$@"; fi
 dotnet build tests/FENRIRELWGAssembly.Tests.vbproj -nologo -v q || exit 1
 runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 export HOME=$(mktemp -d) MONO_IOMAP=all CAM_BOARD="$PWD/tests/board"
