@@ -123,6 +123,9 @@ Public Class FootprintColumnIdentify
         AddHandler btnCancel.Click, AddressOf btnButton_Click
         ' ComboBoxes on FootprintColumnIdentify form --------------------------------------------------------------------------------------------------------------------------
         AddHandler cboColumnSeparationCharacter.SelectedIndexChanged, AddressOf cboComboBox_SelectedIndexChanged
+        ' RadioButtons on FootprintColumnIdentify form -----------------------------------------------------------------------------------------------------------------------
+        AddHandler optHeaders_Yes.CheckedChanged, AddressOf optRB_CheckedChanged
+        AddHandler optHeaders_No.CheckedChanged, AddressOf optRB_CheckedChanged
         ' Panels on FootprintColumnIdentify form ------------------------------------------------------------------------------------------------------------------------------
         AddHandler pnlFirstRow.Scroll, AddressOf pnlPanel_Scroll
     End Sub

@@ -62,7 +62,7 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub FootprintColumns_ShowPreviousAndNextLine_MoveTheRowOnShow()
+    Public Sub FootprintColumns_LineButtonsMoveTheRowOnShowAndTheHeaderOptionIsHandedOn()
         Fresh.Settings()
         Using f As FootprintColumnIdentify = ShownFootprintColumns("Footprint,RefDes", "0603,R1", "0805,C1", "1206,L1")
             f.btnShowNextLine.PerformClick()
@@ -72,6 +72,9 @@ Public Class DialogTests
             f.btnShowPreviousLine.PerformClick()
             Assert.Equal("Footprint,RefDes", f.txtRawData.Text)
             Assert.False(f.btnShowPreviousLine.Enabled)
+            Assert.True(f.HasHeaderRow)
+            f.optHeaders_No.PerformClick()
+            Assert.False(f.HasHeaderRow)
         End Using
     End Sub
 
