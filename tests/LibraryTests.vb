@@ -80,6 +80,22 @@ Public Class LibraryTests
     End Sub
 
     <Fact>
+    Public Sub Settings_KeepTheListsChangedInPlaceForTheNextRun()
+        ' A first run: nothing stored yet, so the lists hold their defaults.
+        Dim strLocal As String = Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)).FullName
+        For Each strStored As String In Directory.GetFiles(strLocal, "user.config", SearchOption.AllDirectories)
+            File.Delete(strStored)
+        Next
+        Dim ThisRun As New FENRIREL.WGAssembly.My.MySettings
+        ThisRun.PickAndPlaceSetups.Add("Std|a|b|0|1|2|3|4|Comma|True")
+        ThisRun.SeparationCharacters.Add(";")
+        ThisRun.Save()
+        Dim NextRun As New FENRIREL.WGAssembly.My.MySettings
+        Assert.Equal({"Std|a|b|0|1|2|3|4|Comma|True"}, NextRun.PickAndPlaceSetups.Cast(Of String))
+        Assert.Equal({";"}, NextRun.SeparationCharacters.Cast(Of String))
+    End Sub
+
+    <Fact>
     Public Sub GetFPGARowOrColumnArray_ReadsTheNamedProfile()
         Dim CC As New ComponentCreator
         CC.SU.FPGA_BGA_PinNumbering.Add("Default_COLUMNS_1|2|3_ROWS_A|B|C")
