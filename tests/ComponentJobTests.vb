@@ -19,6 +19,16 @@ Public Class ComponentJobTests
         Return CC
     End Function
 
+    ''' <summary>
+    ''' Selects the top paste pads whose centres lie in the window, as the user does in the CAM
+    ''' program.
+    ''' </summary>
+    Private Shared Sub SelectOnTopPaste(CC As ComponentCreator, X1 As Double, Y1 As Double, X2 As Double, Y2 As Double)
+        CC.CAM.OnlyCurrentLayer = 1
+        CC.CAM.CurrentLayer = 6
+        CC.CAM.Select("New", X1, Y1, X2, Y2)
+    End Sub
+
     Private Shared Function Row(strRef As String, dblX As Double, dblY As Double, dblOrientation As Double, Optional strSide As String = "Top") As PickAndPlaceRawInfo
         Return New PickAndPlaceRawInfo With {.REF = strRef, .Location_X = dblX, .Location_Y = dblY, .ORIENTATION = dblOrientation, .SIDE = strSide}
     End Function
@@ -64,9 +74,7 @@ Public Class ComponentJobTests
         CC.SU.FPGA_BGA_PinNumbering.Add("Default_COLUMNS_1|2|3_ROWS_A|B")
         CC.SU.SelectedPinProfile = "Default"
         CC.SU.ColumnOrRowFirst = strColumnOrRowFirst
-        CC.CAM.OnlyCurrentLayer = 1
-        CC.CAM.CurrentLayer = 6
-        CC.CAM.Select("New", 0.9, 1.9, 1.1, 2.1)
+        SelectOnTopPaste(CC, 0.9, 1.9, 1.1, 2.1)
 
         Dim cDone As Collection(Of Component) = CC.ConvertComponent(New Component With {.Reference = "U1"}, New Collection(Of Component), New Collection(Of PickAndPlaceRawInfo) From {Row("U1", 1.0, 2.0, 0)})
 
@@ -81,9 +89,7 @@ Public Class ComponentJobTests
     <Fact>
     Public Sub ConvertComponent_LeavesOtherICPadsUnnamedAndMarksAComponentWithNothingSelected()
         Dim CC As ComponentCreator = Creator()
-        CC.CAM.OnlyCurrentLayer = 1
-        CC.CAM.CurrentLayer = 6
-        CC.CAM.Select("New", 0.9, 1.9, 1.1, 2.1)
+        SelectOnTopPaste(CC, 0.9, 1.9, 1.1, 2.1)
         Dim cRows As New Collection(Of PickAndPlaceRawInfo) From {Row("U1", 1.0, 2.0, 0)}
         Dim cDone As Collection(Of Component) = CC.ConvertComponent(New Component With {.Reference = "U1"}, New Collection(Of Component), cRows)
         Assert.Equal(18, cDone.Single.Pads.Count)
@@ -102,9 +108,7 @@ Public Class ComponentJobTests
     <Fact>
     Public Sub AdjustZoomLevel_FramesTheSelectionWithHalfThePercentageOfItsLargerSideAround()
         Dim CC As ComponentCreator = Creator()
-        CC.CAM.OnlyCurrentLayer = 1
-        CC.CAM.CurrentLayer = 6
-        CC.CAM.Select("New", 0.9, 0.9, 1.1, 1.1)
+        SelectOnTopPaste(CC, 0.9, 0.9, 1.1, 1.1)
         CC.AdjustZoomLevel(50)
         Assert.Equal("0.9325, 0.9575, 1.0675, 1.0425", CC.CAM.Frame)
     End Sub

@@ -8,7 +8,7 @@ cd "$here/.."
 if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a -s "-screen 0 1280x1024x24" bash "$here/run.sh" "$@"; fi
 dotnet build tests/FENRIRELWGAssembly.Tests.vbproj -nologo -v q || exit 1
 runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
-export HOME=$(mktemp -d) MONO_IOMAP=all CAM_BOARD="$PWD/tests/board"
+export HOME=$(mktemp -d) MONO_IOMAP=all CAM_BOARD="$PWD/tests/board" LANG=C.UTF-8
 timeout 1200 mono "$runner" tests/bin/Debug/net48/FENRIRELWGAssembly.Tests.dll -parallel none -noshadow -xml "$HOME/results.xml" "$@"
 python3 - "$HOME/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
