@@ -373,9 +373,10 @@ Public Class FootprintColumnIdentify
                                 cstrPotentialIndividualRefDes = GetRefDesCollectionFromString(strLastKnownRefDesString)
                                 For Counter2 As Integer = 0 To cstrPotentialIndividualRefDes.Count - 1
                                     Dim strInsertName As String = ""
-                                    ' Rebuilds the row from its parsed cells joined with commas,
-                                    ' with the reference designator cell replaced by one
-                                    ' designator. The Counter3 = 0 branch avoids a leading comma.
+                                    ' Rebuilds the row from its parsed cells joined with the
+                                    ' separation character, with the reference designator cell
+                                    ' replaced by one designator. The Counter3 = 0 branch avoids a
+                                    ' leading separator.
                                     For Counter3 As Integer = 0 To cstrFirstRow.Count - 1
                                         If Counter3 = 0 Then
                                             Select Case m_RefDesIndex
@@ -387,9 +388,9 @@ Public Class FootprintColumnIdentify
                                         Else
                                             Select Case m_RefDesIndex
                                                 Case Counter3
-                                                    strInsertName &= "," & cstrPotentialIndividualRefDes.Item(Counter2)
+                                                    strInsertName &= m_SeparationCharacter & cstrPotentialIndividualRefDes.Item(Counter2)
                                                 Case Else
-                                                    strInsertName &= "," & cstrFirstRow.Item(Counter3)
+                                                    strInsertName &= m_SeparationCharacter & cstrFirstRow.Item(Counter3)
                                             End Select
                                         End If
                                     Next

@@ -40,6 +40,34 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub FootprintColumns_OK_WithATabSeparator_ListsAsWithCommas()
+        Fresh.Settings()
+        Using f As FootprintColumnIdentify = ShownFootprintColumns("RefDes" & vbTab & "Footprint" & vbTab & "Side" & vbTab & "MPN", "R1-R2" & vbTab & "0603" & vbTab & "Top" & vbTab & "PN-R", "C3, R5" & vbTab & "0805" & vbTab & "Bottom" & vbTab & "PN-C")
+            f.cboColumnSeparationCharacter.SelectedItem = "Tab"
+            f.btnShowPreviousLine.PerformClick()
+            f.btnUseThisLineForHeader.PerformClick()
+            MapColumn(f, 1, f.btnSetFootprintName)
+            MapColumn(f, 0, f.btnSetReferenceDesignator)
+            MapColumn(f, 2, f.btnSetTopBottomSide)
+            MapColumn(f, 3, f.btnSetPartNumber)
+            f.btnOK.PerformClick()
+
+            Assert.Equal({"0603", "0805"}, f.Footprints)
+            Assert.Equal({"0603|||R1|||Top", "0603|||R2|||Top", "0805|||C3|||Bottom", "0805|||R5|||Bottom"}, f.FootprintsAndRefDesAndSide)
+            Assert.Equal({"PN-R|||R1", "PN-R|||R2", "PN-C|||C3", "PN-C|||R5"}, f.PartNumbersAndRefDes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FootprintColumns_OnAFreshProfile_SelectsTheDefaultSeparator()
+        FENRIREL.WGAssembly.My.MySettings.Default.Reset()
+        Using f As FootprintColumnIdentify = ShownFootprintColumns("Footprint,RefDes", "0603,R1")
+            Assert.Equal(",", f.cboColumnSeparationCharacter.SelectedItem)
+            Assert.Equal(2, f.pnlHeader.Controls.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FootprintColumns_MappingAColumnThatAnotherRoleHolds_AsksFirst()
         Fresh.Settings()
         Using f As FootprintColumnIdentify = ShownFootprintColumns("Footprint,RefDes,Side", "0603,R1,Top")
