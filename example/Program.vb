@@ -18,7 +18,7 @@ Module Program
         AddHandler CC.SetStencilValidatorProperty_Event, Sub(s, e) Console.WriteLine("Progress (remaining|R|C|L): " & e.PropertyValue)
 
         Dim Parser As New PickAndPlaceParser With {.CAM = New ViewMatePro.Tool}
-        Dim strResult As String = Parser.ParsePickAndPlaceFileContents(New Collection(Of String)(IO.File.ReadAllLines(strFile)),
+        Dim strResult As String = Parser.ParsePickAndPlaceFileContents(New Collection(Of String)(IO.File.ReadAllLines(strFile).ToList),
                                                                        CC.GetPickAndPlaceSetup(CC.PickAndPlaceSelectedSetupName))
         Console.WriteLine("Read " & strFile & " with setup """ & CC.PickAndPlaceSelectedSetupName & """: " & strResult)
         If strResult <> "OK" Then Return

@@ -18,13 +18,14 @@ Namespace CAMStandIn
     End Class
 
     ''' <summary>
-    ''' An aperture: "C" with Width the diameter, or "R" and "O" with Width and Height.
+    ''' An aperture: "C" with Width the diameter, or "R" and "O" with Width and Height. Two are Equal
+    ''' when their shape and sizes are.
     ''' </summary>
-    Public Class Aperture
+    Public Structure Aperture
         Public Shape As String
         Public Width As Double
         Public Height As Double
-    End Class
+    End Structure
 
     Public Class Layer
         Public Name As String
@@ -75,11 +76,14 @@ Namespace CAMStandIn
 
         ''' <summary>
         ''' RS-274X, only what a board of pads needs: units, coordinate format, C, R and O
-        ''' apertures, aperture selection and flashes. Other commands are skipped.
+        ''' apertures, aperture selection and flashes. Other commands are skipped. The board has one
+        ''' aperture table: a number that an earlier file holds with another aperture gets a free
+        ''' number for this file's pads, and a number the file selects without defining it is kept.
         ''' </summary>
         Private Shared Sub ReadGerber(ByVal strText As String, ByVal L As Layer)
             Dim intDecimals As Integer = 4
             Dim intDCode As Integer = -1
+            Dim FileNumbers As New Dictionary(Of Integer, Integer)
             For Each M As Match In Regex.Matches(strText, "%([^%]*)%|([^*%]+)\*")
                 Dim astrCommands() As String = If(M.Groups(1).Success, M.Groups(1).Value.Split("*"c), {M.Groups(2).Value})
                 For Each strRaw As String In astrCommands
@@ -96,10 +100,14 @@ Namespace CAMStandIn
                         intDecimals = CInt(F.Groups(1).Value)
                     ElseIf A.Success Then
                         Dim dblWidth As Double = Double.Parse(A.Groups(3).Value, Inv)
-                        Apertures(CInt(A.Groups(1).Value)) = New Aperture With {.Shape = A.Groups(2).Value, .Width = dblWidth,
+                        Dim NewAperture As New Aperture With {.Shape = A.Groups(2).Value, .Width = dblWidth,
                             .Height = If(A.Groups(4).Success, Double.Parse(A.Groups(4).Value, Inv), dblWidth)}
+                        Dim intNumber As Integer = CInt(A.Groups(1).Value)
+                        FileNumbers(intNumber) = If(Apertures.ContainsKey(intNumber) AndAlso Not Apertures(intNumber).Equals(NewAperture), Apertures.Keys.Max + 1, intNumber)
+                        Apertures(FileNumbers(intNumber)) = NewAperture
                     ElseIf D.Success AndAlso CInt(D.Groups(1).Value) >= 10 Then
                         intDCode = CInt(D.Groups(1).Value)
+                        If FileNumbers.ContainsKey(intDCode) Then intDCode = FileNumbers(intDCode)
                     ElseIf P.Success Then
                         L.Flashes.Add(New Flash With {.X = CLng(P.Groups(1).Value) / 10 ^ intDecimals,
                                                       .Y = CLng(P.Groups(2).Value) / 10 ^ intDecimals, .DCode = intDCode})

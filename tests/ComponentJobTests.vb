@@ -4,7 +4,7 @@ Imports FENRIREL.WGAssembly
 ''' <summary>
 ''' The component jobs, run through ComponentCreator and MyCAMClasses as the library links them to
 ''' the CAM stand-in, on the board in tests/board (layers 1-4 bottom, 5-8 top: Copper, Paste,
-''' SolderMask, Stencil).
+''' SolderMask, Stencil), whose files each number their apertures from D10, as CAD programs do.
 ''' </summary>
 Public Class ComponentJobTests
 
@@ -55,12 +55,12 @@ Public Class ComponentJobTests
         Assert.Equal({0.09, 0.04}, {R1.Size_X, R1.Size_Y})
         Assert.Equal({2, 2, 2}, {R1.PadQty_SolderPaste_Upper, R1.PadQty_Stencil_Upper, R1.PadQty_SolderMask_Upper})
         Assert.Equal({"SPU 1 D10 0.97,1 0.03x0.04", "SPU 2 D10 1.03,1 0.03x0.04",
-                      "STU 1 D11 0.97,1 0.026x0.036", "STU 2 D11 1.03,1 0.026x0.036",
-                      "MSU 1 D12 0.97,1 0.036x0.046", "MSU 2 D12 1.03,1 0.036x0.046"}, R1.Pads.Select(AddressOf Describe))
-        Assert.Equal({"SPU 1 D13 1.5,0.97 0.04x0.03", "SPU 2 D13 1.5,1.03 0.04x0.03"}, CC.GetPadCollection(cDone(1), "SPU").Select(AddressOf Describe))
-        Assert.Equal({"STU 1 D17 2.04,1 0.045x0.05", "STU 2 D17 1.96,1 0.045x0.05"}, CC.GetPadCollection(cDone(2), "STU").Select(AddressOf Describe))
-        Assert.Equal({"SPL 1 D10 2.97,1 0.03x0.04", "SPL 2 D10 3.03,1 0.03x0.04", "STL 1 D11 2.97,1 0.026x0.036", "STL 2 D11 3.03,1 0.026x0.036",
-                      "MSL 1 D12 2.97,1 0.036x0.046", "MSL 2 D12 3.03,1 0.036x0.046"}, cDone(3).Pads.Select(AddressOf Describe))
+                      "STU 1 D23 0.97,1 0.026x0.036", "STU 2 D23 1.03,1 0.026x0.036",
+                      "MSU 1 D19 0.97,1 0.036x0.046", "MSU 2 D19 1.03,1 0.036x0.046"}, R1.Pads.Select(AddressOf Describe))
+        Assert.Equal({"SPU 1 D16 1.5,0.97 0.04x0.03", "SPU 2 D16 1.5,1.03 0.04x0.03"}, CC.GetPadCollection(cDone(1), "SPU").Select(AddressOf Describe))
+        Assert.Equal({"STU 1 D25 2.04,1 0.045x0.05", "STU 2 D25 1.96,1 0.045x0.05"}, CC.GetPadCollection(cDone(2), "STU").Select(AddressOf Describe))
+        Assert.Equal({"SPL 1 D10 2.97,1 0.03x0.04", "SPL 2 D10 3.03,1 0.03x0.04", "STL 1 D12 2.97,1 0.026x0.036", "STL 2 D12 3.03,1 0.026x0.036",
+                      "MSL 1 D11 2.97,1 0.036x0.046", "MSL 2 D11 3.03,1 0.036x0.046"}, cDone(3).Pads.Select(AddressOf Describe))
         Assert.Equal(8, CC.CAM.GetHighestLoadedLayer)
     End Sub
 
@@ -80,7 +80,7 @@ Public Class ComponentJobTests
 
         Dim cPads As Collection(Of Pad) = CC.GetPadCollection(cDone.Single, "SPU")
         Assert.Equal({"1", "2", "3", "4", "5", "6"}, cPads.Select(Function(p) p.PadNumber))
-        Assert.Equal("SPU 1 D19 0.95,2.025 0.02x0.02", Describe(cPads(0)))
+        Assert.Equal("SPU 1 D18 0.95,2.025 0.02x0.02", Describe(cPads(0)))
         Dim Ordered = cPads.OrderByDescending(Function(p) p.Location_Y).ThenBy(Function(p) p.Location_X)
         Assert.Equal(strNames, String.Join(" ", Ordered.Select(Function(p) p.PadName)))
         Assert.Equal(6, CC.GetPadCollection(cDone.Single, "MSU").Count)
