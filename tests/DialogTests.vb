@@ -60,6 +60,7 @@ Public Class DialogTests
 
     <Fact>
     Public Sub FootprintColumns_OnAFreshProfile_SelectsTheDefaultSeparator()
+        ' As on a new user profile: the settings hold their defaults and none has been read yet.
         FENRIREL.WGAssembly.My.MySettings.Default.Reset()
         Using f As FootprintColumnIdentify = ShownFootprintColumns("Footprint,RefDes", "0603,R1")
             Assert.Equal(",", f.cboColumnSeparationCharacter.SelectedItem)
