@@ -511,6 +511,7 @@ Public Class FootprintColumnIdentify
                                 My.Settings.SelectedSeparationCharacter = ""
                             End Try
                         End If
+                        frmGetSeparationCharacter.Dispose()
 
                     Case "Tab"
                         m_SeparationCharacter = ControlChars.Tab

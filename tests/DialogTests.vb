@@ -112,7 +112,9 @@ Public Class DialogTests
         Dim Settings = Fresh.Settings()
         Using f As FootprintColumnIdentify = ShownFootprintColumns("Footprint;RefDes", "0603;R1"), Steps As New UI
             Assert.Equal({"<Add New>", ",", "|", "Tab", "Space"}, Settings.SeparationCharacters.Cast(Of String))
+            Dim Dialog As GetSeparationCharacter = Nothing
             Dim Enter = Function(strText As String) Sub(d As GetSeparationCharacter)
+                                                        Dialog = d
                                                         d.txtEnterNewSeparationCharacter.Text = strText
                                                         d.btnOK.PerformClick()
                                                     End Sub
@@ -123,6 +125,9 @@ Public Class DialogTests
             Assert.Equal(";", f.cboColumnSeparationCharacter.SelectedItem)
             Assert.Contains(";", Settings.SeparationCharacters.Cast(Of String))
             Assert.Equal(";", Settings.SelectedSeparationCharacter)
+            ' Left to Mono's finalizer, the dialog lays out its text box with a finalized font and
+            ' ends the program.
+            Assert.True(Dialog.IsDisposed)
         End Using
     End Sub
 
