@@ -76,8 +76,7 @@ Public Class LinkToCAMMasterDesigner
             Dim strCAMPath As String = pProc.MainModule.FileName
             ' Kill returns without waiting for the process to end, and the start follows at once.
             pProc.Kill()
-            System.Diagnostics.Process.Start(strCAMPath)
-            intTemp = System.Diagnostics.Process.GetCurrentProcess.Id
+            intTemp = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
@@ -159,8 +158,7 @@ Public Class LinkToViewMateBusiness
             ' Read before Kill, while the module can still be queried.
             Dim strCAMPath As String = pProc.MainModule.FileName
             pProc.Kill()
-            System.Diagnostics.Process.Start(strCAMPath)
-            intTemp = System.Diagnostics.Process.GetCurrentProcess.Id
+            intTemp = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
@@ -234,8 +232,7 @@ Public Class LinkToViewMateDeluxe
             ' Taken before Kill, while the process is still alive.
             Dim strCAMPath As String = pProc.MainModule.FileName
             pProc.Kill()
-            System.Diagnostics.Process.Start(strCAMPath)
-            intTemp = System.Diagnostics.Process.GetCurrentProcess.Id
+            intTemp = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
@@ -309,8 +306,7 @@ Friend Class LinkToViewMatePRO
             ' Must be read while the process still runs.
             Dim strCAMPath As String = pProc.MainModule.FileName
             pProc.Kill()
-            System.Diagnostics.Process.Start(strCAMPath)
-            intTemp = System.Diagnostics.Process.GetCurrentProcess.Id
+            intTemp = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
@@ -337,7 +333,7 @@ Public Class LinkToViewMateProfessional64
         'Start CAM and set CAMMaster process ID
         CAM.Minimize(IsFalse)
         intCAMProcessID = CAM.GetProcessID()
-        ' Exceptions are dropped here with no message, and CAM is returned as it stands.
+        ' Errors are shown, not rethrown, and CAM is returned as it stands.
         Try
             Dim LinkTo As New LinkToViewMateProfessional64
             Dim intTemp As Integer = LinkTo.LinkUp(intCAMProcessID)
@@ -346,6 +342,7 @@ Public Class LinkToViewMateProfessional64
                 CAM = New ViewMateProfessional64.Tool
             End If
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
         Return CAM
     End Function
@@ -372,8 +369,8 @@ Public Class LinkToViewMateProfessional64
     End Function
     Private Function KillViewMateProfessionalAndStartNew(ByVal intCAMID As Integer) As Integer
         Dim intTemp As Integer = -1
-        ' Outside the Try, so an unknown id throws past LinkUp to StartCAM, whose empty Catch
-        ' drops it.
+        ' Outside the Try, so an unknown id throws past LinkUp to StartCAM, whose Catch shows
+        ' it.
         Dim pProc As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessById(intCAMID)
         Try
             Dim strCAMPath As String = pProc.MainModule.FileName
@@ -383,8 +380,9 @@ Public Class LinkToViewMateProfessional64
             ' The id comes from the Process object returned by Start.
             intTemp = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
-        ' -1 if any step threw, and no message is shown.
+        ' -1 if any step threw.
         Return intTemp
     End Function
 End Class
@@ -417,6 +415,7 @@ Public Class LinkToViewMateProfessionals
                 CAM = New ViewMateProfessional.Tool
             End If
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
         Return CAM
     End Function
@@ -450,9 +449,9 @@ Public Class LinkToViewMateProfessionals
             ' Read before Kill, while the module can still be queried.
             Dim strCAMPath As String = pProc.MainModule.FileName
             pProc.Kill()
-            System.Diagnostics.Process.Start(strCAMPath)
-            intTemp = System.Diagnostics.Process.GetCurrentProcess.Id
+            intTemp = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
         ' -1 if any step threw.
         Return intTemp

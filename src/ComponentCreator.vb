@@ -1014,8 +1014,8 @@ Partial Public Class ComponentCreator
                 ' A bad value stops parsing at that field, so later fixed fields keep their
                 ' defaults. The extra fields are still read.
                 Try
-                    PPS.Header = astrTemp(1).Trim
-                    PPS.FirstRow = astrTemp(2).Trim
+                    PPS.Header = astrTemp(1).Trim.Replace(ChrW(166), "|")
+                    PPS.FirstRow = astrTemp(2).Trim.Replace(ChrW(166), "|")
 
                     PPS.ReferenceIndex = CInt(astrTemp(3).Trim)
                     PPS.XIndex = CInt(astrTemp(4).Trim)

@@ -164,6 +164,8 @@ Public Class FootprintColumnIdentify
             Case "btnUseThisLineForHeader"
                 ' The line being shown becomes the header, and the line after it becomes the shown
                 ' data row. PopulateHeaderCollections reads intHeaderIndex, so that is set first.
+                ' On the last line there is no line after it, and the button does nothing.
+                If intFirstRowIndex >= PickAndPlaceContents.Count - 1 Then Exit Select
                 intHeaderIndex = intFirstRowIndex
                 PopulateHeaderCollections()
                 intFirstRowIndex += 1
@@ -172,6 +174,7 @@ Public Class FootprintColumnIdentify
                 PopulateFirstRowCollection(intFirstRowIndex, True)
                 DrawHeaderAndFirstRowLabels()
                 SetLabelColors()
+                DetermineButtonEnableStatus()
 
             Case "btnSetFootprintName"
                 If intSelectedIndex <> -1 Then
@@ -364,10 +367,10 @@ Public Class FootprintColumnIdentify
                     ' becomes 0402,R1,Top, then 0402,R2,Top, then 0402,R3,Top.
                     Dim strLastKnownRefDesString As String = ""
                     For Counter1 As Integer = intStartingIndex To m_PickAndPlaceContents.Count - 1
-                        If m_RefDesIndex <> -1 AndAlso m_PickAndPlaceContents.Item(Counter1).Trim <> "" Then   'Otherwise...the footprints will be on consecutive rows and therefore the refdes is the one below it (all footprint repeated rows have the same RefDes)
+                        If m_PickAndPlaceContents.Item(Counter1).Trim <> "" Then   'Otherwise...the footprints will be on consecutive rows and therefore the refdes is the one below it (all footprint repeated rows have the same RefDes)
                             ' Parse only; the labels on screen keep showing the row being viewed.
                             PopulateFirstRowCollection(Counter1, False)
-                            If m_RefDesIndex <> -1 Then
+                            If m_RefDesIndex <> -1 AndAlso cstrFirstRow.Count > m_RefDesIndex Then
                                 strLastKnownRefDesString = cstrFirstRow.Item(m_RefDesIndex)
                                 Dim cstrPotentialIndividualRefDes As New Collection(Of String)
                                 cstrPotentialIndividualRefDes = GetRefDesCollectionFromString(strLastKnownRefDesString)
@@ -396,6 +399,10 @@ Public Class FootprintColumnIdentify
                                     Next
                                     m_FootprintAndRefDes.Add(strInsertName)
                                 Next
+                            Else
+                                ' With no reference designator cell to split, the row is kept as
+                                ' it is.
+                                m_FootprintAndRefDes.Add(m_PickAndPlaceContents.Item(Counter1))
                             End If
                         End If
                     Next
@@ -430,7 +437,7 @@ Public Class FootprintColumnIdentify
                                 strFootprintAndRefDesAndSide = cstrFirstRow.Item(m_FootprintIndex).Trim
                                 If strFootprintAndRefDesAndSide.Length <> 0 Then
                                     If m_RefDesIndex <> -1 Then
-                                        If cstrFirstRow.Count > m_RefDesIndex - 1 Then
+                                        If cstrFirstRow.Count > m_RefDesIndex Then
                                             strFootprintAndRefDesAndSide &= "|||" & cstrFirstRow.Item(m_RefDesIndex).Trim
                                         Else
                                             strFootprintAndRefDesAndSide &= "|||" & "None"
@@ -455,7 +462,7 @@ Public Class FootprintColumnIdentify
                             Dim strPartNumberAndRefDes As String = ""
                             If m_PartNumberIndex <> -1 AndAlso cstrFirstRow.Count > m_PartNumberIndex Then
                                 strPartNumberAndRefDes = cstrFirstRow.Item(m_PartNumberIndex).Trim
-                                If m_RefDesIndex <> -1 Then
+                                If m_RefDesIndex <> -1 AndAlso cstrFirstRow.Count > m_RefDesIndex Then
                                     strPartNumberAndRefDes &= "|||" & cstrFirstRow.Item(m_RefDesIndex)
                                 Else
                                     strPartNumberAndRefDes &= "|||" & "None"
@@ -694,8 +701,7 @@ Public Class FootprintColumnIdentify
                             cstrFirstRow.Add(cstrItem)
                         End If
                     Next
-                End If
-                If item.StartsWith(",") Then
+                ElseIf item.StartsWith(",") Then
                     cellContent = item.Split(",")
                     For Counter As Integer = 0 To cellContent.GetUpperBound(0)
                         Dim cstrItem As String = cellContent(Counter).Trim
@@ -791,6 +797,7 @@ Public Class FootprintColumnIdentify
                 End Select
 
             Next
+            g.Dispose()
 
         End If
     End Sub
@@ -874,8 +881,8 @@ Public Class FootprintColumnIdentify
             If parts(0).Trim = strPickAndPlaceSetupName Then
                 ppsPickAndPlaceSetup.Name = parts(0).Trim
                 Try
-                    ppsPickAndPlaceSetup.Header = parts(1).Trim
-                    ppsPickAndPlaceSetup.FirstRow = parts(2).Trim
+                    ppsPickAndPlaceSetup.Header = parts(1).Trim.Replace(ChrW(166), "|")
+                    ppsPickAndPlaceSetup.FirstRow = parts(2).Trim.Replace(ChrW(166), "|")
                     ppsPickAndPlaceSetup.ReferenceIndex = CType(parts(3).Trim, Integer)
                     ppsPickAndPlaceSetup.XIndex = CType(parts(4).Trim, Integer)
                     ppsPickAndPlaceSetup.YIndex = CType(parts(5).Trim, Integer)

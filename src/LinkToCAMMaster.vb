@@ -80,8 +80,7 @@ Public Class LinkToCAMMaster
             cm.Kill()
             ' Restarts from the executable path read before the kill, since it cannot be read once
             ' the process has exited.
-            System.Diagnostics.Process.Start(attachedModules)
-            intReturn = Process.GetCurrentProcess.Id
+            intReturn = System.Diagnostics.Process.Start(attachedModules).Id
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -139,6 +139,8 @@ Public Class PickAndPlaceIdentify
                 '
                 '   PickAndPlaceContents(0 to (intFirstRowIndex - 1))
                 '
+                ' On the last line no row would follow the header, and the button does nothing.
+                If intFirstRowIndex >= PickAndPlaceContents.Count - 1 Then Exit Select
                 For intLine As Integer = 0 To intFirstRowIndex - 1
                     PickAndPlaceContents.RemoveAt(0)
                 Next
@@ -172,6 +174,7 @@ Public Class PickAndPlaceIdentify
                 Dim myPickAndPlaceSetupName As New GetPickAndPlaceSetupName
                 myPickAndPlaceSetupName.ShowDialog()
                 strPPSName = myPickAndPlaceSetupName.PickAndPlaceSetupName
+                myPickAndPlaceSetupName.Dispose()
 
                 ' Name provided; save the pick and place setup. A cancelled or empty name saves
                 ' nothing.
@@ -490,10 +493,10 @@ Public Class PickAndPlaceIdentify
                 ' that header. "Ref,X,Y" has an upper bound of 2.
                 If arrData.GetUpperBound(0) <> 0 Then
                     For intLength = 0 To arrData.GetUpperBound(0)
-                        ' Blank fields are dropped, so a column index counts only non-empty
-                        ' fields. For "R1,,10" the value 10 is column 1, not 2, and saved indexes
+                        ' Blank fields are kept, so a column index counts every field, as the
+                        ' parser does. For "R1,,10" the value 10 is column 2, and saved indexes
                         ' follow that count.
-                        If arrData(intLength).Trim <> "" Then cstrHeader_Commas.Add(arrData(intLength).Trim)
+                        cstrHeader_Commas.Add(arrData(intLength).Trim)
                     Next
                 End If
 
@@ -522,7 +525,7 @@ Public Class PickAndPlaceIdentify
                 arrData = strHeader_Stored.Split(Convert.ToChar(","))
                 If arrData.GetUpperBound(0) <> 0 Then
                     For intLength = 0 To arrData.GetUpperBound(0)
-                        If arrData(intLength).Trim <> "" Then cstrHeader_Commas.Add(arrData(intLength).Trim)
+                        cstrHeader_Commas.Add(arrData(intLength).Trim)
                     Next
                 End If
 
@@ -560,7 +563,7 @@ Public Class PickAndPlaceIdentify
                 ' The first-row split has no such check. A row with no commas still adds the whole
                 ' trimmed line as one comma field.
                 For intLength As Integer = 0 To arrData.GetUpperBound(0)
-                    If arrData(intLength).Trim <> "" Then cstrFirstRow_Commas.Add(arrData(intLength).Trim)
+                    cstrFirstRow_Commas.Add(arrData(intLength).Trim)
                 Next
 
                 ' Extract individual array elements using a space as the separator.
@@ -577,7 +580,7 @@ Public Class PickAndPlaceIdentify
 
                 arrData = strFirstRow_Stored.Split(Convert.ToChar(","))
                 For intLength As Integer = 0 To arrData.GetUpperBound(0)
-                    If arrData(intLength).Trim <> "" Then cstrFirstRow_Commas.Add(arrData(intLength).Trim)
+                    cstrFirstRow_Commas.Add(arrData(intLength).Trim)
                 Next
 
                 ' Extract individual array elements using a space as the separator.
@@ -721,6 +724,7 @@ Public Class PickAndPlaceIdentify
                     lblFirstRowItem.BackColor = Color.LightGreen
             End Select
         Next
+        htmlGraphics.Dispose()
 
     End Sub
 
@@ -835,8 +839,8 @@ Public Class PickAndPlaceIdentify
                 ' fields not yet read keep their defaults, and the partial setup is still
                 ' returned.
                 Try
-                    PPS.Header = arrData(1).Trim
-                    PPS.FirstRow = arrData(2).Trim
+                    PPS.Header = arrData(1).Trim.Replace(ChrW(166), "|")
+                    PPS.FirstRow = arrData(2).Trim.Replace(ChrW(166), "|")
                     PPS.ReferenceIndex = CInt(arrData(3).Trim)
                     PPS.XIndex = CInt(arrData(4).Trim)
                     PPS.YIndex = CInt(arrData(5).Trim)
@@ -882,9 +886,9 @@ Public Class PickAndPlaceIdentify
         m_PPS.FirstRow = strFirstRow
         ' Record layout: Name|Header|FirstRow|Ref|X|Y|Orientation|Side|Separator|HasHeaderRow,
         ' then extra "Name ~ value" fields from position 10 on. GetPickAndPlaceSetup reads the
-        ' first ten fields by position, so a name, header or first row holding "|" moves every
-        ' later field along.
-        Return PPS.Name & "|" & PPS.Header & "|" & PPS.FirstRow & "|" & PPS.ReferenceIndex.ToString & "|" & PPS.XIndex.ToString & "|" & PPS.YIndex.ToString & "|" & PPS.OrientationIndex.ToString & "|" & PPS.SideIndex.ToString & "|" & PPS.SeparationCharacter & "|" & PPS.HasHeaderRow.ToString & "|" & "Footprint ~ " & PPS.FootprintIndex
+        ' first ten fields by position, so a "|" in the header or first row is written as the
+        ' broken bar ChrW(166), which the readers turn back. A name cannot hold "|".
+        Return PPS.Name & "|" & PPS.Header.Replace("|", ChrW(166)) & "|" & PPS.FirstRow.Replace("|", ChrW(166)) & "|" & PPS.ReferenceIndex.ToString & "|" & PPS.XIndex.ToString & "|" & PPS.YIndex.ToString & "|" & PPS.OrientationIndex.ToString & "|" & PPS.SideIndex.ToString & "|" & PPS.SeparationCharacter & "|" & PPS.HasHeaderRow.ToString & "|" & "Footprint ~ " & PPS.FootprintIndex
     End Function
 
     Private Sub DetermineButtonEnableStatus()

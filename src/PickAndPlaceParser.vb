@@ -127,13 +127,13 @@ Public Class PickAndPlaceParser
 
 				Dim RawData() As String = cstrPickAndPlaceFileContents(i).Split(delimeter)
 
-				' Empty fields are dropped before indexing, so column indexes count non-empty
-				' fields only. Example: "R1,,10,20" split on comma keeps R1, 10, 20, and index 1
-				' is "10".
+				' Only a space separator drops empty fields, which runs of spaces give. Other
+				' separators keep them, as PickAndPlaceIdentify counts its columns: "R1,,10,20"
+				' split on comma has "" at index 1 and "10" at index 2.
 				Dim NonNullData As New Collection(Of String)
 
 				For j As Integer = 0 To RawData.GetUpperBound(0)
-					If (RawData(j).Trim <> "") Then
+					If (RawData(j).Trim <> "" OrElse delimeter <> " "c) Then
 						NonNullData.Add(RawData(j).Trim)
 					End If
 				Next
@@ -279,13 +279,13 @@ Public Class PickAndPlaceParser
 					End Select
 
 				Catch ex As Exception
-					MessageBox.Show(ex.Message)
+					Throw
 				End Try
 			End If
 		Next
 
-		' Reached when no mil or mm suffix matched; dblReturn holds its -1000 start value or the
-		' last number parsed.
-		Return dblReturn
+		' Reached when no mil or mm suffix matched, so the text is no coordinate; the row is
+		' reported as an error.
+		Throw New InvalidNumberFormatException()
 	End Function
 End Class

@@ -66,8 +66,11 @@ Partial Public Class SetupFPGA_BGA_Numbering
             Case "btnSaveProfileAs"
                 ' InputBox returns an empty string on Cancel as well, so cancelling also shows the
                 ' blank-name message.
-                Dim strPinProfileName As String = InputBox("Please enter the name of the new Pin Profile:")
-                If strPinProfileName <> "" Then
+                ' The name is stored trimmed, and "_" separates the fields of its stored entry.
+                Dim strPinProfileName As String = InputBox("Please enter the name of the new Pin Profile:").Trim
+                If strPinProfileName.Contains("_") Then
+                    MessageBox.Show("The Pin Profile Name cannot contain the ""_"" character.", "Illegal Character", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ElseIf strPinProfileName <> "" Then
                     SavePinProfile(strPinProfileName)
                 Else
                     MessageBox.Show("Pin Profile Name cannot be blank.", "No New Pin Profile Created", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -160,8 +163,8 @@ Partial Public Class SetupFPGA_BGA_Numbering
         Dim stringProfileNamesEnumerator As Collections.Specialized.StringEnumerator = m_FPGA_BGA_PinNumbering.GetEnumerator
         Do While stringProfileNamesEnumerator.MoveNext
             ' Profile entries have the form "Name_COLUMNS_c1|c2|..._ROWS_r1|r2|...", so splitting
-            ' on "_" yields name, COLUMNS, column list, ROWS, row list. A "_" in a name or label
-            ' shifts these tokens.
+            ' on "_" yields name, COLUMNS, column list, ROWS, row list. A "_" in a label shifts
+            ' these tokens; Save Profile As refuses one in a name.
             Dim strTokens() As String = stringProfileNamesEnumerator.Current.Split("_"c)
             cboFPGA_BGA_PinNameProfile.Items.Add(strTokens(0).Trim)
         Loop

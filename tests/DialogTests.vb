@@ -22,7 +22,7 @@ Public Class DialogTests
     <Fact>
     Public Sub FootprintColumns_OK_ListsEachFootprintOnceAndARowPerDesignator()
         Fresh.Settings()
-        Using f As FootprintColumnIdentify = ShownFootprintColumns("Footprint,RefDes,Side,PartNumber", "0603,R1-R3,Top,PN-R", "0805,""C3, R5-R7"",Bottom,PN-C", "0603,R9,Top,PN-R")
+        Using f As FootprintColumnIdentify = ShownFootprintColumns("Footprint,RefDes,Side,PartNumber", "0603,R1-R3,Top,PN-R", "0805,""C3, R5-R7"",Bottom,PN-C", "0603,R9,Top,PN-R", "1206,""L1"",Top,""PN-L""")
             Assert.False(f.btnOK.Enabled)
             MapColumn(f, 0, f.btnSetFootprintName)
             MapColumn(f, 1, f.btnSetReferenceDesignator)
@@ -31,11 +31,30 @@ Public Class DialogTests
             f.btnOK.PerformClick()
 
             Assert.Equal(DialogResult.OK, f.DialogResult)
-            Assert.Equal({"0603", "0805"}, f.Footprints)
+            Assert.Equal({"0603", "0805", "1206"}, f.Footprints)
             Assert.Equal({"0603|||R1|||Top", "0603|||R2|||Top", "0603|||R3|||Top", "0805|||C3|||Bottom", "0805|||R5|||Bottom",
-                          "0805|||R6|||Bottom", "0805|||R7|||Bottom", "0603|||R9|||Top"}, f.FootprintsAndRefDesAndSide)
-            Assert.Equal({"PN-R|||R1", "PN-R|||R2", "PN-R|||R3", "PN-C|||C3", "PN-C|||R5", "PN-C|||R6", "PN-C|||R7", "PN-R|||R9"}, f.PartNumbersAndRefDes)
+                          "0805|||R6|||Bottom", "0805|||R7|||Bottom", "0603|||R9|||Top", "1206|||L1|||Top"}, f.FootprintsAndRefDesAndSide)
+            Assert.Equal({"PN-R|||R1", "PN-R|||R2", "PN-R|||R3", "PN-C|||C3", "PN-C|||R5", "PN-C|||R6", "PN-C|||R7", "PN-R|||R9", "PN-L|||L1"}, f.PartNumbersAndRefDes)
             Assert.Equal("0805,R6,Bottom,PN-C", f.PickAndPlaceContents(6))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FootprintColumns_OK_KeepsTheRowsWithNoDesignatorCell()
+        Fresh.Settings()
+        Using f As FootprintColumnIdentify = ShownFootprintColumns("PartNumber,Footprint,RefDes", "PN-R,0603,R1-R2", "PN-C,0805")
+            MapColumn(f, 1, f.btnSetFootprintName)
+            MapColumn(f, 2, f.btnSetReferenceDesignator)
+            MapColumn(f, 0, f.btnSetPartNumber)
+            f.btnOK.PerformClick()
+            Assert.Equal({"0603|||R1|||None", "0603|||R2|||None", "0805|||None|||None"}, f.FootprintsAndRefDesAndSide)
+            Assert.Equal({"PN-R|||R1", "PN-R|||R2", "PN-C|||None"}, f.PartNumbersAndRefDes)
+        End Using
+        Using f As FootprintColumnIdentify = ShownFootprintColumns("PartNumber,Footprint,RefDes", "PN-R,0603,R1-R2", "PN-C,0805")
+            MapColumn(f, 1, f.btnSetFootprintName)
+            f.btnOK.PerformClick()
+            Assert.Equal({"0603", "0805"}, f.Footprints)
+            Assert.Equal({"0603|||None|||None", "0805|||None|||None"}, f.FootprintsAndRefDesAndSide)
         End Using
     End Sub
 
@@ -104,6 +123,13 @@ Public Class DialogTests
             Assert.True(f.HasHeaderRow)
             f.optHeaders_No.PerformClick()
             Assert.False(f.HasHeaderRow)
+            f.btnUseThisLineForHeader.PerformClick()
+            Assert.True(f.btnShowPreviousLine.Enabled)
+            f.btnShowNextLine.PerformClick()
+            f.btnUseThisLineForHeader.PerformClick()
+            f.btnUseThisLineForHeader.PerformClick()
+            Assert.Equal("1206,L1", f.txtRawData.Text)
+            Assert.False(f.btnShowNextLine.Enabled)
         End Using
     End Sub
 
@@ -201,12 +227,14 @@ Public Class DialogTests
             Using Steps As New UI
                 Steps.When(Of Form)(InputBoxAnswer("Default")).Answer("OK").When(Of Form)(InputBoxAnswer("")).Answer("OK")
                 f.btnSaveProfileAs.PerformClick()
-                Steps.When(Of Form)(InputBoxAnswer("Mine"))
+                Steps.When(Of Form)(InputBoxAnswer("My_Pins")).Answer("OK")
+                f.btnSaveProfileAs.PerformClick()
+                Steps.When(Of Form)(InputBoxAnswer(" Mine "))
                 f.btnSaveProfileAs.PerformClick()
                 f.txtRow_PinName_2.Text = "Q"
                 Steps.When(Of Form)(InputBoxAnswer("Mine")).Answer("Yes")
                 f.btnSaveProfileAs.PerformClick()
-                Assert.Equal({"Cannot Overwrite Default Pin Profile", "No New Pin Profile Created", "Pin Profile Already Exists"}, Steps.Captions)
+                Assert.Equal({"Cannot Overwrite Default Pin Profile", "No New Pin Profile Created", "Illegal Character", "Pin Profile Already Exists"}, Steps.Captions)
             End Using
             Assert.Equal("Mine", f.SelectedPinProfile)
             Assert.StartsWith("Mine_COLUMNS_A|2|3|", f.FPGA_BGA_PinNumbering(2))

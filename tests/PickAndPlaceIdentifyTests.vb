@@ -7,13 +7,14 @@ Imports FENRIREL.WGAssembly
 Public Class PickAndPlaceIdentifyTests
 
     ''' <summary>
-    ''' Clicks each column and its Set button: reference 0, X 1, Y 2, orientation 3, side 4 and, when
-    ''' given, footprint.
+    ''' Clicks each column and its Set button: reference, X, Y, orientation and side, at 0 to 4 unless
+    ''' given, and, when given, footprint.
     ''' </summary>
-    Private Shared Sub SetColumns(f As PickAndPlaceIdentify, Optional intFootprint As Integer = -1)
+    Private Shared Sub SetColumns(f As PickAndPlaceIdentify, Optional intFootprint As Integer = -1, Optional aintColumns() As Integer = Nothing)
         Dim Buttons() As Button = {f.btnSetReferenceDesignator, f.btnSetComponentLocation_X, f.btnSetComponentLocation_Y, f.btnSetComponentOrientation, f.btnSetTopBottomSide}
+        If aintColumns Is Nothing Then aintColumns = {0, 1, 2, 3, 4}
         For i As Integer = 0 To 4
-            UI.ClickLabel(f.pnlFirstRow, "lblFirstRowItem_" & i.ToString)
+            UI.ClickLabel(f.pnlFirstRow, "lblFirstRowItem_" & aintColumns(i).ToString)
             Buttons(i).PerformClick()
         Next
         If intFootprint <> -1 Then
@@ -64,6 +65,23 @@ Public Class PickAndPlaceIdentifyTests
     End Sub
 
     <Fact>
+    Public Sub Parser_ReadsAnEmptyCellAsItsOwnColumn()
+        Fresh.Settings()
+        Dim PPP As New PickAndPlaceParser
+        Using Steps As New UI
+            Steps.When(Of PickAndPlaceIdentify)(
+                Sub(f)
+                    SetColumns(f, -1, {0, 2, 3, 4, 5})
+                    f.btnSavePickAndPlaceSetup.PerformClick()
+                End Sub).When(SaveAs("Values")).Answer("OK")
+            Assert.Equal("OK", PPP.ParsePickAndPlaceFileContents(New Collection(Of String) From {"Ref,Value,X,Y,Rot,Side", "TP1,,3,4,0,Top", "R1,10k,1,2,90,Top"}, New PickAndPlaceSetup))
+        End Using
+        Assert.Equal({"TP1", "R1"}, PPP.PickAndPlaceInfo_Original_Top.Select(Function(r) r.REF))
+        Assert.Equal({3, 4, 0}, {PPP.PickAndPlaceInfo_Original_Top(0).Location_X, PPP.PickAndPlaceInfo_Original_Top(0).Location_Y, PPP.PickAndPlaceInfo_Original_Top(0).ORIENTATION})
+        Assert.Equal(90, PPP.PickAndPlaceInfo_Original_Top(1).ORIENTATION)
+    End Sub
+
+    <Fact>
     Public Sub Parser_WithASpaceSeparatedFileAndNoHeader_ReadsEveryRow()
         Fresh.Settings()
         Dim PPP As New PickAndPlaceParser
@@ -97,6 +115,14 @@ Public Class PickAndPlaceIdentifyTests
             Assert.Equal({"Error in Pick and Place File"}, Answers.Captions)
         End Using
         Assert.Equal("R1", PPP.PickAndPlaceInfo_Original_Top.Single.REF)
+        ' A coordinate that is no number, with or without a unit, is an error too.
+        For Each strX As String In {"1.2.3", "1.2.3mm"}
+            Using Answers As New UI
+                Answers.Answer("OK")
+                Assert.Equal("Error", PPP.ParsePickAndPlaceFileContents(New Collection(Of String) From {"Ref,X,Y,Rot,Side", "R1," & strX & ",2,0,Top"}, PPS))
+                Assert.Equal({"Error in Pick and Place File"}, Answers.Captions)
+            End Using
+        Next
     End Sub
 
     <Fact>
@@ -136,6 +162,23 @@ Public Class PickAndPlaceIdentifyTests
                 Assert.Equal({0, 1, 2, 3, 4, 5}, {PPS.ReferenceIndex, PPS.XIndex, PPS.YIndex, PPS.OrientationIndex, PPS.SideIndex, PPS.FootprintIndex})
                 Assert.Equal("R1,1,2,0,Top,0603", PPS.FirstRow)
             Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Save_OfAFileWithVerticalLinesReadsBackItsColumns()
+        Fresh.Settings()
+        Using f As PickAndPlaceIdentify = Shown("Ref | X | Y | Rot | Side", "R1 | 1 | 2 | 0 | Top")
+            SetColumns(f, -1, {0, 2, 4, 6, 8})
+            Using Steps As New UI
+                Steps.When(SaveAs("Bars")).Answer("OK")
+                f.btnSavePickAndPlaceSetup.PerformClick()
+                For Each PPS As PickAndPlaceSetup In {f.GetMyPickAndPlaceSetup("Bars"), New ComponentCreator().GetPickAndPlaceSetup("Bars")}
+                    Assert.Equal({0, 2, 4, 6, 8}, {PPS.ReferenceIndex, PPS.XIndex, PPS.YIndex, PPS.OrientationIndex, PPS.SideIndex})
+                    Assert.Equal({"Ref | X | Y | Rot | Side", "Space"}, {PPS.Header, PPS.SeparationCharacter})
+                Next
+                Assert.Equal({"Pick And Place File Saved"}, Steps.Captions)
+            End Using
         End Using
     End Sub
 
@@ -193,6 +236,8 @@ Public Class PickAndPlaceIdentifyTests
             Assert.Equal(Drawing.Color.LightGreen, f.pnlFirstRow.Controls("lblFirstRowItem_1").BackColor)
             f.btnShowNextLine.PerformClick()
             Assert.Equal("R2,3,4", f.txtRawData.Text)
+            f.btnUseThisLineForHeader.PerformClick()
+            Assert.Equal({"R2,3,4", "Ref,X,Y"}, {f.txtRawData.Text, f.PickAndPlaceContents(0)})
         End Using
     End Sub
 
