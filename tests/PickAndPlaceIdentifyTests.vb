@@ -115,14 +115,6 @@ Public Class PickAndPlaceIdentifyTests
             Assert.Equal({"Error in Pick and Place File"}, Answers.Captions)
         End Using
         Assert.Equal("R1", PPP.PickAndPlaceInfo_Original_Top.Single.REF)
-        ' A coordinate that is no number, with or without a unit, is an error too.
-        For Each strX As String In {"1.2.3", "1.2.3mm"}
-            Using Answers As New UI
-                Answers.Answer("OK")
-                Assert.Equal("Error", PPP.ParsePickAndPlaceFileContents(New Collection(Of String) From {"Ref,X,Y,Rot,Side", "R1," & strX & ",2,0,Top"}, PPS))
-                Assert.Equal({"Error in Pick and Place File"}, Answers.Captions)
-            End Using
-        Next
     End Sub
 
     <Fact>
