@@ -25,8 +25,7 @@ Public Class LinkToCAMMasterDesigner
         intCAMProcessID = CAM.GetProcessID()
         Try
             Dim LinkTo As New LinkToCAMMaster
-            Dim intTemp As Integer = LinkTo.LinkUp(intCAMProcessID)
-            If intTemp <> intCAMProcessID Then
+            If LinkTo.LinkUp(intCAMProcessID) <> intCAMProcessID Then
                 AC = New PentaLogix.COMConnect.AccessCAM
                 CAM = New CAMMasterDesigner.ToolClass
             End If
@@ -66,7 +65,7 @@ Public Class LinkToCAMMasterDesigner
         Return intNewCAMProcessID
     End Function
     Private Function KillCAMMasterDesignerAndStartNew(ByVal intCAMID As Integer) As Integer
-        Dim intTemp As Integer = -1
+        Dim intReturn As Integer = -1
         ' This lookup sits outside the Try, so an id with no running process throws to the caller
         ' instead of returning -1.
         Dim pProc As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessById(intCAMID)
@@ -76,12 +75,12 @@ Public Class LinkToCAMMasterDesigner
             Dim strCAMPath As String = pProc.MainModule.FileName
             ' Kill returns without waiting for the process to end, and the start follows at once.
             pProc.Kill()
-            intTemp = System.Diagnostics.Process.Start(strCAMPath).Id
+            intReturn = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
         ' Stays -1 if reading the path, killing or starting threw.
-        Return intTemp
+        Return intReturn
     End Function
 End Class
 ''' <summary>
@@ -113,10 +112,9 @@ Public Class LinkToViewMateBusiness
             ' Constructing a second instance runs its field initializers too, creating another
             ' Tool, though only its LinkUp is used here.
             Dim LinkTo As New LinkToViewMateBusiness
-            Dim intTemp As Integer = LinkTo.LinkUp(intCAMProcessID)
             ' A different id means the first activation failed and a restart was tried, or -1 came
             ' back.
-            If intTemp <> intCAMProcessID Then
+            If LinkTo.LinkUp(intCAMProcessID) <> intCAMProcessID Then
                 AC = New PentaLogix.COMConnect.AccessCAM
                 CAM = New ViewMateBusiness.Tool
             End If
@@ -151,19 +149,19 @@ Public Class LinkToViewMateBusiness
         Return intNewViewMateBusinessProcessID
     End Function
     Private Function KillViewMateBusinessAndStartNew(ByVal intCAMID As Integer) As Integer
-        Dim intTemp As Integer = -1
+        Dim intReturn As Integer = -1
         ' Outside the Try, so a missing process throws out of LinkUp rather than returning -1.
         Dim pProc As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessById(intCAMID)
         Try
             ' Read before Kill, while the module can still be queried.
             Dim strCAMPath As String = pProc.MainModule.FileName
             pProc.Kill()
-            intTemp = System.Diagnostics.Process.Start(strCAMPath).Id
+            intReturn = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
         ' -1 if any step in the Try threw.
-        Return intTemp
+        Return intReturn
     End Function
 End Class
 ''' <summary>
@@ -185,15 +183,14 @@ Public Class LinkToViewMateDeluxe
     ''' <returns>CAM process object</returns>
     ''' <remarks></remarks>
     Friend Function StartCAM() As ViewMateDeluxe.Tool
-        'Start ViewMate DeluxeDoct
+        'Start ViewMate Deluxe
         CAM.Minimize(IsFalse)
         intCAMProcessID = CAM.GetProcessID()
         Try
             ' Its field initializer creates another ViewMateDeluxe.Tool as well.
             Dim LinkTo As New LinkToViewMateDeluxe
-            Dim intTemp As Integer = LinkTo.LinkUp(intCAMProcessID)
             ' A mismatch means activation of the read id failed and a restart was tried.
-            If intTemp <> intCAMProcessID Then
+            If LinkTo.LinkUp(intCAMProcessID) <> intCAMProcessID Then
                 AC = New PentaLogix.COMConnect.AccessCAM
                 CAM = New ViewMateDeluxe.Tool
             End If
@@ -225,19 +222,19 @@ Public Class LinkToViewMateDeluxe
         Return intNewViewMateDeluxeProcessID
     End Function
     Private Function KillViewMateDeluxeAndStartNew(ByVal intCAMID As Integer) As Integer
-        Dim intTemp As Integer = -1
+        Dim intReturn As Integer = -1
         ' Not in the Try, so an unknown id throws to the caller.
         Dim pProc As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessById(intCAMID)
         Try
             ' Taken before Kill, while the process is still alive.
             Dim strCAMPath As String = pProc.MainModule.FileName
             pProc.Kill()
-            intTemp = System.Diagnostics.Process.Start(strCAMPath).Id
+            intReturn = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
         ' -1 if reading, killing or starting threw.
-        Return intTemp
+        Return intReturn
     End Function
 End Class
 ''' <summary>
@@ -265,9 +262,8 @@ Friend Class LinkToViewMatePRO
         Try
             ' Its field initializer creates another ViewMatePro.ToolClass.
             Dim LinkTo As New LinkToViewMatePRO
-            Dim intTemp As Integer = LinkTo.LinkUp(intCAMProcessID)
             ' Differs only when the first activation failed and a restart was tried.
-            If intTemp <> intCAMProcessID Then
+            If LinkTo.LinkUp(intCAMProcessID) <> intCAMProcessID Then
                 AC = New PentaLogix.COMConnect.AccessCAM
                 CAM = New ViewMatePro.Tool
             End If
@@ -299,19 +295,19 @@ Friend Class LinkToViewMatePRO
         Return intNewViewMatePROProcessID
     End Function
     Private Function KillViewMatePROAndStartNew(ByVal intCAMID As Integer) As Integer
-        Dim intTemp As Integer = -1
+        Dim intReturn As Integer = -1
         ' Outside the Try, so a vanished process throws out of LinkUp.
         Dim pProc As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessById(intCAMID)
         Try
             ' Must be read while the process still runs.
             Dim strCAMPath As String = pProc.MainModule.FileName
             pProc.Kill()
-            intTemp = System.Diagnostics.Process.Start(strCAMPath).Id
+            intReturn = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
         ' -1 if any step threw.
-        Return intTemp
+        Return intReturn
     End Function
 End Class
 ''' <summary>
@@ -336,8 +332,7 @@ Public Class LinkToViewMateProfessional64
         ' Errors are shown, not rethrown, and CAM is returned as it stands.
         Try
             Dim LinkTo As New LinkToViewMateProfessional64
-            Dim intTemp As Integer = LinkTo.LinkUp(intCAMProcessID)
-            If intTemp <> intCAMProcessID Then
+            If LinkTo.LinkUp(intCAMProcessID) <> intCAMProcessID Then
                 AC = New PentaLogix.COMConnect.AccessCAM
                 CAM = New ViewMateProfessional64.Tool
             End If
@@ -368,7 +363,7 @@ Public Class LinkToViewMateProfessional64
         Return intNewViewMateProfessionalProcessID
     End Function
     Private Function KillViewMateProfessionalAndStartNew(ByVal intCAMID As Integer) As Integer
-        Dim intTemp As Integer = -1
+        Dim intReturn As Integer = -1
         ' Outside the Try, so an unknown id throws past LinkUp to StartCAM, whose Catch shows
         ' it.
         Dim pProc As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessById(intCAMID)
@@ -378,12 +373,12 @@ Public Class LinkToViewMateProfessional64
             ' Blocks until the old instance has ended before the same executable is started again.
             pProc.WaitForExit()
             ' The id comes from the Process object returned by Start.
-            intTemp = System.Diagnostics.Process.Start(strCAMPath).Id
+            intReturn = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
         ' -1 if any step threw.
-        Return intTemp
+        Return intReturn
     End Function
 End Class
 ''' <summary>
@@ -408,9 +403,8 @@ Public Class LinkToViewMateProfessionals
         Try
             ' Its field initializer creates another ViewMateProfessional.ToolClass.
             Dim LinkTo As New LinkToViewMateProfessionals
-            Dim intTemp As Integer = LinkTo.LinkUp(intCAMProcessID)
             ' A mismatch means the first activation failed and a restart was tried.
-            If intTemp <> intCAMProcessID Then
+            If LinkTo.LinkUp(intCAMProcessID) <> intCAMProcessID Then
                 AC = New PentaLogix.COMConnect.AccessCAM
                 CAM = New ViewMateProfessional.Tool
             End If
@@ -442,19 +436,19 @@ Public Class LinkToViewMateProfessionals
         Return intNewViewMateProfessionalProcessID
     End Function
     Private Function KillViewMateProfessionalAndStartNew(ByVal intCAMID As Integer) As Integer
-        Dim intTemp As Integer = -1
+        Dim intReturn As Integer = -1
         ' Outside the Try, so an unknown id throws past LinkUp.
         Dim pProc As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessById(intCAMID)
         Try
             ' Read before Kill, while the module can still be queried.
             Dim strCAMPath As String = pProc.MainModule.FileName
             pProc.Kill()
-            intTemp = System.Diagnostics.Process.Start(strCAMPath).Id
+            intReturn = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
         ' -1 if any step threw.
-        Return intTemp
+        Return intReturn
     End Function
 End Class
 ''' <summary>

@@ -34,10 +34,10 @@ Public Class LinkToCAMMaster64
         Me.intCAMProcessID = CAM.GetProcessID
         Try
             ' A separate instance runs the check, so this object's fields are untouched by it.
-            Dim NewTempClass As New LinkToCAMMaster64
+            Dim LinkTo As New LinkToCAMMaster64
 
             'Does the current instance of CAM, respond to Me.IntCAMProcessID
-            If (NewTempClass.LinkUp(intCAMProcessID) <> Me.intCAMProcessID) Then
+            If (LinkTo.LinkUp(intCAMProcessID) <> Me.intCAMProcessID) Then
                 Me.AC = New PentaLogix.COMConnect.AccessCAM
                 Me.CAM = New CAMMaster64.ToolClass
             End If
@@ -74,14 +74,14 @@ Public Class LinkToCAMMaster64
         Dim intReturn As Integer = -1
 
         ' Outside the Try, so an ID with no running process throws out of this method.
-        Dim cm As Process = Process.GetProcessById(intCAMID)
+        Dim pProc As Process = Process.GetProcessById(intCAMID)
 
         Try
-            Dim attachedModules As String = cm.MainModule.FileName
-            cm.Kill()
+            Dim strCAMPath As String = pProc.MainModule.FileName
+            pProc.Kill()
             ' Restarts from the executable path read before the kill, since it cannot be read once
             ' the process has exited.
-            intReturn = System.Diagnostics.Process.Start(attachedModules).Id
+            intReturn = System.Diagnostics.Process.Start(strCAMPath).Id
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
