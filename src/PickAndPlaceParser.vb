@@ -90,9 +90,9 @@ Public Class PickAndPlaceParser
 		If (PPS.Name = "") Then
 			Dim dlgIdentifier As New PickAndPlaceIdentify()
 			dlgIdentifier.PickAndPlaceContents = cstrPickAndPlaceFileContents
-			Dim didentifierresult As DialogResult = dlgIdentifier.ShowDialog
+			Dim dlrResult As DialogResult = dlgIdentifier.ShowDialog
 
-			If (didentifierresult = Windows.Forms.DialogResult.OK) Then
+			If (dlrResult = Windows.Forms.DialogResult.OK) Then
 				PPS = dlgIdentifier.PPS
 
 				intREFIndex = PPS.ReferenceIndex
@@ -113,19 +113,19 @@ Public Class PickAndPlaceParser
 
 		For i As Integer = intStartThisLoopAt To cstrPickAndPlaceFileContents.Count - 1
 			If (cstrPickAndPlaceFileContents(i) <> vbNullString) Then
-				Dim delimeter As Char
+				Dim delimiter As Char
 				' The setup may name the separator ("Space", "Comma") or hold the character
 				' itself; any other string goes through CChar.
 				Select Case PPS.SeparationCharacter
 					Case "Space", " "
-						delimeter = " "c
+						delimiter = " "c
 					Case "Comma", ","
-						delimeter = ","c
+						delimiter = ","c
 					Case Else
-						delimeter = CChar(PPS.SeparationCharacter)
+						delimiter = CChar(PPS.SeparationCharacter)
 				End Select
 
-				Dim RawData() As String = cstrPickAndPlaceFileContents(i).Split(delimeter)
+				Dim RawData() As String = cstrPickAndPlaceFileContents(i).Split(delimiter)
 
 				' Only a space separator drops empty fields, which runs of spaces give. Other
 				' separators keep them, as PickAndPlaceIdentify counts its columns: "R1,,10,20"
@@ -133,7 +133,7 @@ Public Class PickAndPlaceParser
 				Dim NonNullData As New Collection(Of String)
 
 				For j As Integer = 0 To RawData.GetUpperBound(0)
-					If (RawData(j).Trim <> "" OrElse delimeter <> " "c) Then
+					If (RawData(j).Trim <> "" OrElse delimiter <> " "c) Then
 						NonNullData.Add(RawData(j).Trim)
 					End If
 				Next
@@ -223,64 +223,60 @@ Public Class PickAndPlaceParser
 				' "m". Matching is exact and case-sensitive, so "MM" or " mm" reach Case Else.
 				Dim ExtractedWordsLetters As String = strDoubleToConvert.Substring(i)
 
-				Try
-					dblReturn = GC.c2dbl(ChopIntoPieces(0).Trim, Me.ciCurrentCulture)
-					'Do we have a mm or mil extension?
+				dblReturn = GC.c2dbl(ChopIntoPieces(0).Trim, Me.ciCurrentCulture)
+				'Do we have a mm or mil extension?
 
-					Select Case (ExtractedWordsLetters)
-						Case "mil"
-							'Return in inches
-							Dim strUnits As String = CAM.Units
-							' Example: "100mil" gives 0.1 inch, 2.54 mm or 0.254 cm; an unlisted
-							' CAM unit leaves the value unchanged.
-							Select Case strUnits
-								Case "inch"
-									'VM Pro is in inches
-									dblReturn /= 1000.0
+				Select Case (ExtractedWordsLetters)
+					Case "mil"
+						'Return in inches
+						Dim strUnits As String = CAM.Units
+						' Example: "100mil" gives 0.1 inch, 2.54 mm or 0.254 cm; an unlisted
+						' CAM unit leaves the value unchanged.
+						Select Case strUnits
+							Case "inch"
+								'VM Pro is in inches
+								dblReturn /= 1000.0
 
-								Case "mil"
-									'VM Pro is in mils
+							Case "mil"
+								'VM Pro is in mils
 
-								Case "cm"
-									'VM Pro is in centimeters
-									dblReturn *= 0.00254
-								Case "mm"
-									'VM Pro is in mm
-									dblReturn *= 0.0254
-							End Select
+							Case "cm"
+								'VM Pro is in centimeters
+								dblReturn *= 0.00254
+							Case "mm"
+								'VM Pro is in mm
+								dblReturn *= 0.0254
+						End Select
 
-							Return dblReturn
+						Return dblReturn
 
-						Case "mm"
-							'Return in millimeters
-							Dim strUnits As String = CAM.Units
-							' Example: "2.54mm" gives 0.1 inch, 100 mil or 0.254 cm; an unlisted
-							' CAM unit leaves the value unchanged.
-							Select Case strUnits
-								Case "inch"
-									'VM Pro is in inches
-									dblReturn /= 25.4
+					Case "mm"
+						'Return in millimeters
+						Dim strUnits As String = CAM.Units
+						' Example: "2.54mm" gives 0.1 inch, 100 mil or 0.254 cm; an unlisted
+						' CAM unit leaves the value unchanged.
+						Select Case strUnits
+							Case "inch"
+								'VM Pro is in inches
+								dblReturn /= 25.4
 
-								Case "mil"
-									'VM Pro is in mils
-									dblReturn *= 39.37007874015748#
+							Case "mil"
+								'VM Pro is in mils
+								dblReturn *= 39.37007874015748#
 
-								Case "cm"
-									'VM Pro is in centimeters
-									dblReturn /= 10.0#
+							Case "cm"
+								'VM Pro is in centimeters
+								dblReturn /= 10.0#
 
-								Case "mm"
-									'VM Pro is in mm
-							End Select
+							Case "mm"
+								'VM Pro is in mm
+						End Select
 
-							Return dblReturn
-						Case Else
-							MessageBox.Show("Additional cases need to be handled in PickAndPlaceParser; Convert2Double", "Alert to Programmer!", MessageBoxButtons.OK, MessageBoxIcon.Error)
-					End Select
+						Return dblReturn
+					Case Else
+						MessageBox.Show("Additional cases need to be handled in PickAndPlaceParser; Convert2Double", "Alert to Programmer!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+				End Select
 
-				Catch ex As Exception
-					Throw
-				End Try
 			End If
 		Next
 
