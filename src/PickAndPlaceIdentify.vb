@@ -332,9 +332,7 @@ Public Class PickAndPlaceIdentify
 
                 ' This local PPS hides the form property. It only feeds the stored preview; m_PPS
                 ' is replaced only by the Use Stored button.
-                Dim PPS As New PickAndPlaceSetup
-
-                PPS = GetPickAndPlaceSetup(cboStoredPickAndPlaceSetups.SelectedItem.ToString)
+                Dim PPS As PickAndPlaceSetup = GetPickAndPlaceSetup(cboStoredPickAndPlaceSetups.SelectedItem.ToString)
                 strHeader_Stored = PPS.Header
                 strFirstRow_Stored = PPS.FirstRow
 
@@ -366,12 +364,12 @@ Public Class PickAndPlaceIdentify
         '               "lblFirstRowItem_0", "lblFirstRowItem_1" or "lblFirstRowItem_10"
         '
 
-        Dim myarray() As String = DirectCast(sender, Label).Name.Split(New Char() {"_"c})
+        Dim strNameParts() As String = DirectCast(sender, Label).Name.Split(New Char() {"_"c})
 
         Try
             ' Label names end in "_n", so "lblHeader_3" and "lblFirstRowItem_3" both select column
             ' 3. Clicking a header or its value picks the same column.
-            intSelectedIndex = CInt(myarray(1).Trim)
+            intSelectedIndex = CInt(strNameParts(1).Trim)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -488,7 +486,7 @@ Public Class PickAndPlaceIdentify
 
                 ' Extract individual array elements using a comma as the separator.
                 strHeader = PickAndPlaceContents.Item(0)
-                arrData = strHeader.Split(Convert.ToChar(","))
+                arrData = strHeader.Split(","c)
                 ' An upper bound of 0 means no comma was found, so the comma list stays empty for
                 ' that header. "Ref,X,Y" has an upper bound of 2.
                 If arrData.GetUpperBound(0) <> 0 Then
@@ -511,7 +509,7 @@ Public Class PickAndPlaceIdentify
                 End If
 
                 ' Extract individual array elements using a vertical line | as the separator.
-                arrData = strHeader.Split(Convert.ToChar("|"))
+                arrData = strHeader.Split("|"c)
                 If arrData.GetUpperBound(0) = 0 Then Return
 
                 For intLength = 0 To arrData.GetUpperBound(0)
@@ -522,7 +520,7 @@ Public Class PickAndPlaceIdentify
                 If pnlHeader_Stored.Controls.Count <> 0 Then pnlHeader_Stored.Controls.Clear()
 
                 ' Extract individual array elements using a comma as the separator.
-                arrData = strHeader_Stored.Split(Convert.ToChar(","))
+                arrData = strHeader_Stored.Split(","c)
                 If arrData.GetUpperBound(0) <> 0 Then
                     For intLength = 0 To arrData.GetUpperBound(0)
                         cstrHeader_Commas.Add(arrData(intLength).Trim)
@@ -559,7 +557,7 @@ Public Class PickAndPlaceIdentify
                 ' Extract individual array elements using a comma as the separator.
                 Dim arrData() As String = {}
 
-                arrData = strFirstRow.Split(Convert.ToChar(","))
+                arrData = strFirstRow.Split(","c)
                 ' The first-row split has no such check. A row with no commas still adds the whole
                 ' trimmed line as one comma field.
                 For intLength As Integer = 0 To arrData.GetUpperBound(0)
@@ -578,7 +576,7 @@ Public Class PickAndPlaceIdentify
                 ' Extract individual array elements using a comma as the separator.
                 Dim arrData() As String = {}
 
-                arrData = strFirstRow_Stored.Split(Convert.ToChar(","))
+                arrData = strFirstRow_Stored.Split(","c)
                 For intLength As Integer = 0 To arrData.GetUpperBound(0)
                     cstrFirstRow_Commas.Add(arrData(intLength).Trim)
                 Next
@@ -639,7 +637,7 @@ Public Class PickAndPlaceIdentify
         Dim strCurrentLabel As String = ""
         Dim strFirstRowItem As String = ""
 
-        Dim htmlGraphics As System.Drawing.Graphics = Me.CreateGraphics
+        Dim formGraphics As System.Drawing.Graphics = Me.CreateGraphics
         ' Only as many columns as the shorter of the header and first row are drawn. Extra fields
         ' on either side get no label.
         For intIndex As Integer = 0 To Math.Min(cstrCurrentHeader.Count, cstrCurrentFirstRow.Count) - 1
@@ -650,15 +648,15 @@ Public Class PickAndPlaceIdentify
             ' are of the same length.
             '
             strCurrentLabel = cstrCurrentHeader(intIndex)
-            Dim sizeF1 As System.Drawing.SizeF = htmlGraphics.MeasureString(strCurrentLabel, Me.Font)
+            Dim sizeF1 As System.Drawing.SizeF = formGraphics.MeasureString(strCurrentLabel, Me.Font)
             strFirstRowItem = cstrCurrentFirstRow(intIndex)
-            Dim sizeF2 As System.Drawing.SizeF = htmlGraphics.MeasureString(strFirstRowItem, Me.Font)
-            Dim intThingLength As Integer = -1
+            Dim sizeF2 As System.Drawing.SizeF = formGraphics.MeasureString(strFirstRowItem, Me.Font)
+            Dim intLabelWidth As Integer = -1
 
             Try
                 ' The width is the wider of the two texts plus 3 pixels. Measurements of 41.6 and
                 ' 20.2 give CInt(41.6) + 3 = 45.
-                intThingLength = CInt(Math.Max(sizeF1.Width, sizeF2.Width)) + 3
+                intLabelWidth = CInt(Math.Max(sizeF1.Width, sizeF2.Width)) + 3
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
                 Exit For
@@ -673,7 +671,7 @@ Public Class PickAndPlaceIdentify
             ' labels fills its panel.
             lblHeader.Height = intLabelHeight
             lblHeader.Left = intXLocation
-            lblHeader.Width = intThingLength
+            lblHeader.Width = intLabelWidth
             ' Columns start 20 pixels in, with a 5-pixel gap. Widths of 45 and 30 put the labels
             ' at Left 20 and 70.
             intXLocation += lblHeader.Width + 5
@@ -724,7 +722,7 @@ Public Class PickAndPlaceIdentify
                     lblFirstRowItem.BackColor = Color.LightGreen
             End Select
         Next
-        htmlGraphics.Dispose()
+        formGraphics.Dispose()
 
     End Sub
 
@@ -732,11 +730,11 @@ Public Class PickAndPlaceIdentify
 
         Dim label As Label = Nothing
 
-        For Each thing As Control In pnlHeader.Controls
+        For Each ctrl As Control In pnlHeader.Controls
             ' Only Label controls carry a column index in their names; any other control in the
             ' panel is skipped.
-            If thing.GetType.Name = "Label" Then
-                label = CType(thing, Label)
+            If ctrl.GetType.Name = "Label" Then
+                label = CType(ctrl, Label)
 
                 '------------------------------------------------------------'
                 ' Determine which label was clicked. Extract the index.     '
@@ -744,13 +742,13 @@ Public Class PickAndPlaceIdentify
                 '   intNumber = "lblHeader_0" or "lblHeader_10"             '
                 '------------------------------------------------------------'
 
-                Dim myarray() As String = label.Name.Split(New Char() {"_"c})
+                Dim strNameParts() As String = label.Name.Split(New Char() {"_"c})
                 Dim intNumber As Integer = -1
 
                 Try
                     ' A label name without a numeric "_n" suffix stops the recolouring of every
                     ' label after it in this panel.
-                    intNumber = CInt(myarray(1).Trim)
+                    intNumber = CInt(strNameParts(1).Trim)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     Return
@@ -776,19 +774,19 @@ Public Class PickAndPlaceIdentify
             End If
         Next
 
-        For Each thing As Control In pnlFirstRow.Controls
-            If thing.GetType.Name = "Label" Then
-                label = CType(thing, Label)
+        For Each ctrl As Control In pnlFirstRow.Controls
+            If ctrl.GetType.Name = "Label" Then
+                label = CType(ctrl, Label)
                 '------------------------------------------------------------'
                 ' Determine which label was clicked. Extract the index.     '
                 '                                                           '
                 '   intNumber = "lblFirstRowItem_0" or "lblFirstRowItem_10" '
                 '------------------------------------------------------------'
-                Dim myarray() As String = label.Name.Split(New Char() {"_"c})
+                Dim strNameParts() As String = label.Name.Split(New Char() {"_"c})
                 Dim intNumber As Integer = -1
 
                 Try
-                    intNumber = CInt(myarray(1).Trim)
+                    intNumber = CInt(strNameParts(1).Trim)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     Return
@@ -821,9 +819,7 @@ Public Class PickAndPlaceIdentify
     ''' as GetPickAndPlaceSetup.
     ''' </summary>
     Public Function GetMyPickAndPlaceSetup(strPickAndPlaceSetupName As String) As PickAndPlaceSetup
-        Dim PPS As New PickAndPlaceSetup
-        PPS = GetPickAndPlaceSetup(strPickAndPlaceSetupName)
-        Return PPS
+        Return GetPickAndPlaceSetup(strPickAndPlaceSetupName)
     End Function
 
     Private Function GetPickAndPlaceSetup(strPickAndPlaceSetupName As String) As PickAndPlaceSetup
@@ -832,7 +828,7 @@ Public Class PickAndPlaceIdentify
 
         For Each Savedsetup As String In My.Settings.PickAndPlaceSetups
             ' Field 0 is the name. The match is exact after trimming and is case-sensitive.
-            Dim arrData() As String = Savedsetup.Split(Convert.ToChar("|"))
+            Dim arrData() As String = Savedsetup.Split("|"c)
             If arrData(0).Trim = strPickAndPlaceSetupName Then
                 PPS.Name = arrData(0).Trim
                 ' A record with fewer than ten fields throws here. The message is shown, the
@@ -858,7 +854,7 @@ Public Class PickAndPlaceIdentify
                 ' As the attributes are defined, add them here
                 If arrData.GetUpperBound(0) > 9 Then
                     For i As Integer = 10 To arrData.GetUpperBound(0)
-                        Dim arrAttributes() As String = arrData(i).Split(Convert.ToChar("~"))
+                        Dim arrAttributes() As String = arrData(i).Split("~"c)
                         Select Case arrAttributes(0).Trim
                             Case "Footprint"
                                 Try
@@ -946,15 +942,14 @@ Public Class PickAndPlaceIdentify
         '
         ' The setup name is passed as a parameter.
         '
-        Dim strHEY As String = "OK"
+        Dim strReturnValue As String = "OK"
         Dim intExistingIndex As Integer = -1
 
-        For Each PickAndPlaceSetupName As String In My.Settings.PickAndPlaceSetups
-            Dim arrData() As String = PickAndPlaceSetupName.Split(Convert.ToChar("|"))
-            Dim PPS As New PickAndPlaceSetup
+        For Each strSavedSetup As String In My.Settings.PickAndPlaceSetups
+            Dim arrData() As String = strSavedSetup.Split("|"c)
             ' Each stored entry is parsed in full just to compare names, so a malformed entry
             ' raises its message boxes during a save as well.
-            PPS = GetPickAndPlaceSetup(arrData(0).Trim)
+            Dim PPS As PickAndPlaceSetup = GetPickAndPlaceSetup(arrData(0).Trim)
 
             If PPS.Name = strPPSName Then
                 strMessage = "A Pick and Place Setup called """ & strPPSName & """ already exists." & vbNewLine & vbNewLine
@@ -969,7 +964,7 @@ Public Class PickAndPlaceIdentify
                         ' Only the index is noted here. The removal waits until after the loop,
                         ' because changing the StringCollection during For Each breaks the
                         ' enumeration.
-                        intExistingIndex = My.Settings.PickAndPlaceSetups.IndexOf(PickAndPlaceSetupName)
+                        intExistingIndex = My.Settings.PickAndPlaceSetups.IndexOf(strSavedSetup)
                         Exit For
                     Case DialogResult.No
                         Return "User Cancelled"
@@ -988,7 +983,7 @@ Public Class PickAndPlaceIdentify
         My.Settings.PickAndPlaceSetups.Add(CreatePickAndPlaceSetupString(m_PPS))
         My.Settings.Save()
 
-        Return strHEY
+        Return strReturnValue
     End Function
 
     ''' <summary>
@@ -1020,8 +1015,8 @@ Public Class PickAndPlaceIdentify
     ''' </summary>
     Private Sub LoadStoredPickAndPlaceComboBoxItems()
         If cboStoredPickAndPlaceSetups.Items.Count <> 0 Then cboStoredPickAndPlaceSetups.Items.Clear()
-        For Each PickAndPlaceSetupName As String In My.Settings.PickAndPlaceSetups
-            Dim arrData() As String = PickAndPlaceSetupName.Split(Convert.ToChar("|"))
+        For Each strSavedSetup As String In My.Settings.PickAndPlaceSetups
+            Dim arrData() As String = strSavedSetup.Split("|"c)
             cboStoredPickAndPlaceSetups.Items.Add(arrData(0).Trim)
         Next
     End Sub
@@ -1037,7 +1032,7 @@ Public Class PickAndPlaceIdentify
         '-------------------------------------------------------------------------
         If My.Settings.PickAndPlaceSetups.Count <> 0 Then
             For i As Integer = 0 To My.Settings.PickAndPlaceSetups.Count - 1
-                Dim arrData() As String = My.Settings.PickAndPlaceSetups(i).Split(Convert.ToChar("|"))
+                Dim arrData() As String = My.Settings.PickAndPlaceSetups(i).Split("|"c)
                 If arrData(0).Trim = strPickAndPlaceSetupName Then
                     intItemToDelete = i
                     Exit For
