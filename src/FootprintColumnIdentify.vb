@@ -361,7 +361,7 @@ Public Class FootprintColumnIdentify
                         strFootprintHeader = m_PickAndPlaceContents.Item(0)
                     End If
                     ' Get the ref designators...if you have them previously mapped
-                    Dim m_FootprintAndRefDes As New Collection(Of String)
+                    Dim cstrFootprintAndRefDes As New Collection(Of String)
                     ' First pass: each non-blank data row becomes one row per designator in its
                     ' reference designator cell. With m_RefDesIndex 1, the row 0402,R1-R3,Top
                     ' becomes 0402,R1,Top, then 0402,R2,Top, then 0402,R3,Top.
@@ -372,8 +372,7 @@ Public Class FootprintColumnIdentify
                             PopulateFirstRowCollection(Counter1, False)
                             If m_RefDesIndex <> -1 AndAlso cstrFirstRow.Count > m_RefDesIndex Then
                                 strLastKnownRefDesString = cstrFirstRow.Item(m_RefDesIndex)
-                                Dim cstrPotentialIndividualRefDes As New Collection(Of String)
-                                cstrPotentialIndividualRefDes = GetRefDesCollectionFromString(strLastKnownRefDesString)
+                                Dim cstrPotentialIndividualRefDes As Collection(Of String) = GetRefDesCollectionFromString(strLastKnownRefDesString)
                                 For Counter2 As Integer = 0 To cstrPotentialIndividualRefDes.Count - 1
                                     Dim strInsertName As String = ""
                                     ' Rebuilds the row from its parsed cells joined with the
@@ -397,12 +396,12 @@ Public Class FootprintColumnIdentify
                                             End Select
                                         End If
                                     Next
-                                    m_FootprintAndRefDes.Add(strInsertName)
+                                    cstrFootprintAndRefDes.Add(strInsertName)
                                 Next
                             Else
                                 ' With no reference designator cell to split, the row is kept as
                                 ' it is.
-                                m_FootprintAndRefDes.Add(m_PickAndPlaceContents.Item(Counter1))
+                                cstrFootprintAndRefDes.Add(m_PickAndPlaceContents.Item(Counter1))
                             End If
                         End If
                     Next
@@ -411,8 +410,8 @@ Public Class FootprintColumnIdentify
                     ' The header goes back at index 0, so the second pass can start at the same
                     ' intStartingIndex and still skip it.
                     If strFootprintHeader <> "" Then m_PickAndPlaceContents.Add(strFootprintHeader)
-                    For Counter1 As Integer = 0 To m_FootprintAndRefDes.Count - 1
-                        m_PickAndPlaceContents.Add(m_FootprintAndRefDes.Item(Counter1))
+                    For Counter1 As Integer = 0 To cstrFootprintAndRefDes.Count - 1
+                        m_PickAndPlaceContents.Add(cstrFootprintAndRefDes.Item(Counter1))
                     Next
                     ' Finally the "Footprints"
                     For Counter1 As Integer = intStartingIndex To m_PickAndPlaceContents.Count - 1
@@ -543,9 +542,9 @@ Public Class FootprintColumnIdentify
     ''' </summary>
     Private Sub lblHeaderOrFirstRow_Click(sender As Object, ea As EventArgs)
         Dim lblTheLabel As Label = CType(sender, Label)
-        Dim strNameNoUnderscore() As String = lblTheLabel.Name.Split("_"c)
+        Dim strNameParts() As String = lblTheLabel.Name.Split("_"c)
         Try
-            intSelectedIndex = CType(strNameNoUnderscore(1).Trim, Integer)
+            intSelectedIndex = CType(strNameParts(1).Trim, Integer)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -696,17 +695,17 @@ Public Class FootprintColumnIdentify
                 If item.EndsWith(",") Then
                     cellContent = item.Split(",")
                     For Counter As Integer = 0 To cellContent.GetUpperBound(0)
-                        Dim cstrItem As String = cellContent(Counter).Trim
-                        If cstrItem <> "" Then
-                            cstrFirstRow.Add(cstrItem)
+                        Dim strItem As String = cellContent(Counter).Trim
+                        If strItem <> "" Then
+                            cstrFirstRow.Add(strItem)
                         End If
                     Next
                 ElseIf item.StartsWith(",") Then
                     cellContent = item.Split(",")
                     For Counter As Integer = 0 To cellContent.GetUpperBound(0)
-                        Dim cstrItem As String = cellContent(Counter).Trim
-                        If cstrItem <> "" Then
-                            cstrFirstRow.Add(cstrItem)
+                        Dim strItem As String = cellContent(Counter).Trim
+                        If strItem <> "" Then
+                            cstrFirstRow.Add(strItem)
                         End If
                     Next
                 End If
@@ -811,10 +810,10 @@ Public Class FootprintColumnIdentify
         For Each ctl As Control In pnlHeader.Controls
             If ctl.GetType.Name = "Label" Then
                 thelabel = CType(ctl, Label)
-                Dim strNameNoUnderscore() As String = thelabel.Name.Split("_"c)
+                Dim strNameParts() As String = thelabel.Name.Split("_"c)
                 Dim intLabelIndex As Integer = -1
                 Try
-                    intLabelIndex = CType(strNameNoUnderscore(1).Trim, Integer)
+                    intLabelIndex = CType(strNameParts(1).Trim, Integer)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     Return
@@ -836,10 +835,10 @@ Public Class FootprintColumnIdentify
         For Each ctl As Control In pnlFirstRow.Controls         ' Set the labels of the "First Row"
             If ctl.GetType.Name = "Label" Then
                 thelabel = CType(ctl, Label)
-                Dim strNameNoUnderscore() As String = thelabel.Name.Split("_"c)
+                Dim strNameParts() As String = thelabel.Name.Split("_"c)
                 Dim intLabelIndex As Integer = -1
                 Try
-                    intLabelIndex = CType(strNameNoUnderscore(1).Trim, Integer)
+                    intLabelIndex = CType(strNameParts(1).Trim, Integer)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     Return
@@ -860,11 +859,7 @@ Public Class FootprintColumnIdentify
         Next
     End Sub
     Public Function GetMyPickAndPlaceSetup(strPickAndPlaceSetupName As String) As PickAndPlaceSetup
-        Dim myPickAndPlaceSetup As New PickAndPlaceSetup
-
-        Dim newPickAndPlaceSetuo As PickAndPlaceSetup = GetPickAndPlaceSetup(strPickAndPlaceSetupName)
-
-        Return newPickAndPlaceSetuo
+        Return GetPickAndPlaceSetup(strPickAndPlaceSetupName)
     End Function
     ''' <summary>
     ''' Looks up a setup stored in My.Settings.PickAndPlaceSetups as "|"-separated fields. The fixed
@@ -1029,9 +1024,9 @@ Public Class FootprintColumnIdentify
         If strMultipleRefDes.Contains(",") Then
             Dim strPotentialMultipleRefDesSplit() As String = strMultipleRefDes.Split(","c)
             For Counter1 As Integer = 0 To strPotentialMultipleRefDesSplit.GetUpperBound(0)
-                Dim strIndivdualRefDes As String = strPotentialMultipleRefDesSplit(Counter1).Trim
-                If strIndivdualRefDes.Contains("-"c) Then
-                    Dim strRefDesSplit() As String = strIndivdualRefDes.Split("-"c)
+                Dim strIndividualRefDes As String = strPotentialMultipleRefDesSplit(Counter1).Trim
+                If strIndividualRefDes.Contains("-"c) Then
+                    Dim strRefDesSplit() As String = strIndividualRefDes.Split("-"c)
                     ' Only the left side supplies the root, so "R5-7" and "R5-R7" both expand to
                     ' R5, R6, R7.
                     strBeginningRefDesRoot = GetRootFromRefDes(strRefDesSplit(0).Trim)
@@ -1041,7 +1036,7 @@ Public Class FootprintColumnIdentify
                         cstrReturn.Add(strBeginningRefDesRoot & Counter2.ToString)
                     Next
                 Else
-                    cstrReturn.Add(strIndivdualRefDes)
+                    cstrReturn.Add(strIndividualRefDes)
                 End If
             Next
         Else
@@ -1068,20 +1063,20 @@ Public Class FootprintColumnIdentify
     ''' </summary>
     Private Function GetIntegerFromRefDesString(strInputString As String) As Integer
         Dim intReturn As Integer = -1
-        Dim listString As String = ""
-        Dim listInteger As Integer = -1
+        Dim strDigits As String = ""
+        Dim intDigit As Integer = -1
         For Counter As Integer = 0 To strInputString.ToArray.GetUpperBound(0)
             Dim strCharacter As String = strInputString.Substring(Counter, 1)
             Try
                 ' A non-digit character fails this conversion and is skipped by the empty Catch.
-                listInteger = CType(strCharacter, Integer)
-                listString &= listInteger.ToString
+                intDigit = CType(strCharacter, Integer)
+                strDigits &= intDigit.ToString
             Catch ex As Exception
                 ' Do nothing...unable to parse string
             End Try
         Next
-        If listString <> "" Then
-            intReturn = CType(listString, Integer)
+        If strDigits <> "" Then
+            intReturn = CType(strDigits, Integer)
         Else
             Return intReturn
         End If
