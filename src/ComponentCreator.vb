@@ -82,9 +82,7 @@ Partial Public Class ComponentCreator
         'and send to be processed if it is a resistor, capacitor or inductor.
         Dim pri As PickAndPlaceRawInfo = Nothing
 
-        Dim total As Integer = cppriPickAndPlaceInfoToProcess.Count
-        Dim counter As Integer = 0
-        Dim c As Integer = total
+        Dim intRemaining As Integer = cppriPickAndPlaceInfoToProcess.Count
         Dim intRCount As Integer = 0
         Dim intCCount As Integer = 0
         Dim intLCount As Integer = 0
@@ -251,12 +249,11 @@ Partial Public Class ComponentCreator
                         End With
                     End If
             End Select
-            counter += 1
-            c -= 1
+            intRemaining -= 1
             ' The progress string is "remaining|R|C|L" and is sent after every row, converted or
             ' not. After 3 of 10 rows with one resistor and two capacitors converted it reads
             ' "7|1|2|0".
-            Dim strStencilValidatorValues As String = c.ToString
+            Dim strStencilValidatorValues As String = intRemaining.ToString
             strStencilValidatorValues &= "|" & intRCount.ToString
             strStencilValidatorValues &= "|" & intCCount.ToString
             strStencilValidatorValues &= "|" & intLCount.ToString
@@ -277,13 +274,13 @@ Partial Public Class ComponentCreator
         With CAM
             .CrosshairDragged = IsFalse
             'the next line will give the next empty layer number. can be +, but not -.
-            Dim temp1 As Integer = .GetHighestLoadedLayer + 1
+            Dim intEmptyLayer As Integer = .GetHighestLoadedLayer + 1
 
             ' The selection is copied to a new layer above every loaded one, so pins can be picked
             ' and deleted there. That layer is removed at the end.
-            .ReplicateSelected(temp1)
-            .MakeOnlyVisibleLayers(temp1.ToString)
-            .CurrentLayer = temp1
+            .ReplicateSelected(intEmptyLayer)
+            .MakeOnlyVisibleLayers(intEmptyLayer.ToString)
+            .CurrentLayer = intEmptyLayer
 
             'get the footprint for the component.
             Select Case C.Reference.Substring(0, 1).ToUpper
@@ -302,7 +299,7 @@ Partial Public Class ComponentCreator
             End Select
 
             'While this does delete the layer the data is copied to, it doesn't output anything to screen 
-            .LayerDelete(temp1, "All", IsFalse)
+            .LayerDelete(intEmptyLayer, "All", IsFalse)
         End With
         Return C
     End Function
@@ -456,8 +453,7 @@ Partial Public Class ComponentCreator
                     'locate pads in cam350 and keep track of information for pads
                     astrSelectionInfoParts = CStr(.SelectClosestAndInfo("New")).Split(",")
 
-                    Dim Pad As New Pad
-                    Pad = GetPadDetailsFromSelection(astrSelectionInfoParts)
+                    Dim Pad As Pad = GetPadDetailsFromSelection(astrSelectionInfoParts)
                     intPadCount += 1
                     Pad.PadNumber = intPadCount.ToString
                     Pad.PadType = strLayerType
@@ -623,8 +619,8 @@ Partial Public Class ComponentCreator
     ''' </summary>
     Private Function GetComponentFromPickAndPlaceRawInfo(ByVal PPRI As PickAndPlaceRawInfo) As Component
         'get the selected information for the x,y and shape info from CAM350
-        Dim strTemp As String
-        Dim astrTemp() As String
+        Dim strSelectionDimensions As String
+        Dim astrSelectionDimensions() As String
         Dim MinX As Double = 0
         Dim MinY As Double = 0
         Dim MaxX As Double = 0
@@ -639,13 +635,13 @@ Partial Public Class ComponentCreator
 
         ' GetSelectionDimensions gives "minX,minY,maxX,maxY" of the current selection. On a parse
         ' failure the component comes back with Status "Error", no size and no pads.
-        strTemp = CAM.GetSelectionDimensions(IsFalse, IsTrue)
-        astrTemp = strTemp.Split(",")
+        strSelectionDimensions = CAM.GetSelectionDimensions(IsFalse, IsTrue)
+        astrSelectionDimensions = strSelectionDimensions.Split(",")
         Try
-            MinX = CDbl(astrTemp(0).Trim)
-            MinY = CDbl(astrTemp(1).Trim)
-            MaxX = CDbl(astrTemp(2).Trim)
-            MaxY = CDbl(astrTemp(3).Trim)
+            MinX = CDbl(astrSelectionDimensions(0).Trim)
+            MinY = CDbl(astrSelectionDimensions(1).Trim)
+            MaxX = CDbl(astrSelectionDimensions(2).Trim)
+            MaxY = CDbl(astrSelectionDimensions(3).Trim)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Comp.Status = "Error"
@@ -752,12 +748,12 @@ Partial Public Class ComponentCreator
 
             .Select("New", MinX, MinY, MaxX, MaxY)
 
-            Dim temp As String = .GetSelectionElementCounts
+            Dim strSelectionElements As String = .GetSelectionElementCounts
 
 
             ' An empty count string means nothing lies in the box, so that layer's quantity is
             ' recorded as 0 rather than left unset.
-            If temp = "" Then
+            If strSelectionElements = "" Then
                 Select Case strLayerType
                     Case "SPU"
                         C.PadQty_SolderPaste_Upper = 0
@@ -775,7 +771,7 @@ Partial Public Class ComponentCreator
 
                 Return C
             Else
-                Dim pads() As String = temp.Split(",")
+                Dim pads() As String = strSelectionElements.Split(",")
                 'record the number of pads on the scren.
                 Dim intNumberOfPads As Integer = 0
                 intNumberOfPads = CInt(pads(2).Trim)
@@ -814,19 +810,19 @@ Partial Public Class ComponentCreator
         'LowerLeftY -0.029325 LowerLeftY -0.029325  LowerLeftY -0.029325 LowerLeftY -0.029325 
         'UpperRightY 0.0105 UpperRightY 0.0105  UpperRightY 0.0105 UpperRightY 0.0105
 
-        Dim strTemp As String
-        Dim astrTemp() As String
+        Dim strSelectionDimensions As String
+        Dim astrSelectionDimensions() As String
 
         With CAM
-            strTemp = .GetSelectionDimensions(IsFalse, IsTrue)
-            astrTemp = strTemp.Split(",")
+            strSelectionDimensions = .GetSelectionDimensions(IsFalse, IsTrue)
+            astrSelectionDimensions = strSelectionDimensions.Split(",")
             ' Needs a current selection. If its dimensions cannot be parsed, the zoom is left
             ' unchanged.
             Try
-                MinX = CDbl(astrTemp(0).Trim)
-                MinY = CDbl(astrTemp(1).Trim)
-                MaxX = CDbl(astrTemp(2).Trim)
-                MaxY = CDbl(astrTemp(3).Trim)
+                MinX = CDbl(astrSelectionDimensions(0).Trim)
+                MinY = CDbl(astrSelectionDimensions(1).Trim)
+                MaxX = CDbl(astrSelectionDimensions(2).Trim)
+                MaxY = CDbl(astrSelectionDimensions(3).Trim)
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
                 Exit Sub
@@ -852,13 +848,13 @@ Partial Public Class ComponentCreator
             ' selection at 50 percent gets 0.04*50/200 = 0.01 per side, so the frame is 0.06 by
             ' 0.04.
             dblDistance = (dblDistanceToUse * dblPercentAboveFrame) / (2 * 100)
-            Dim strTemp2 As String = ""
-            strTemp2 = CStr(Math.Round(MinX - dblDistance, 6))
-            strTemp2 = strTemp2 & ", " & CStr(Math.Round(MinY - dblDistance, 6))
-            strTemp2 = strTemp2 & ", " & CStr(Math.Round(MaxX + dblDistance, 6))
-            strTemp2 = strTemp2 & ", " & CStr(Math.Round(MaxY + dblDistance, 6))
+            Dim strFrame As String = ""
+            strFrame = CStr(Math.Round(MinX - dblDistance, 6))
+            strFrame = strFrame & ", " & CStr(Math.Round(MinY - dblDistance, 6))
+            strFrame = strFrame & ", " & CStr(Math.Round(MaxX + dblDistance, 6))
+            strFrame = strFrame & ", " & CStr(Math.Round(MaxY + dblDistance, 6))
             ' Frame takes "minX, minY, maxX, maxY".
-            .Frame = strTemp2
+            .Frame = strFrame
             .ZoomOnFrame()
         End With
     End Sub
@@ -985,13 +981,11 @@ Partial Public Class ComponentCreator
                 ' Each stored setup is "name|header|first
                 ' row|ref|x|y|orientation|side|separator|has header", followed by optional
                 ' "key~value" fields.
-                Dim astrTemp() As String = setup.Split("|")
+                Dim arrData() As String = setup.Split("|")
 
-                PPS = New PickAndPlaceSetup
-                PPS.Name = astrTemp(0).Trim
                 ' Re-reads the entry by name. With duplicate names, later entries overwrite
                 ' earlier ones field by field, and every copy gets the merged result.
-                PPS = GetPickAndPlaceSetup(PPS.Name)
+                PPS = GetPickAndPlaceSetup(arrData(0).Trim)
                 m_PickAndPlaceSetups.Add(PPS)
             Next
         Else
@@ -1007,36 +1001,36 @@ Partial Public Class ComponentCreator
         ' My.Settings.PickAndPlaceSetups must not be Nothing; GetPickAndPlaceSetups creates it
         ' when missing. An unknown name returns a setup with default values and no Name.
         For Each setup As String In My.Settings.PickAndPlaceSetups
-            Dim astrTemp() As String = setup.Split("|")
-            If astrTemp(0).Trim = strPickAndPlaceSetupName Then
-                'We now have the correct setup in the astrTemp so parse it for each value.
-                PPS.Name = astrTemp(0).Trim
+            Dim arrData() As String = setup.Split("|")
+            If arrData(0).Trim = strPickAndPlaceSetupName Then
+                'We now have the correct setup in the arrData so parse it for each value.
+                PPS.Name = arrData(0).Trim
                 ' A bad value stops parsing at that field, so later fixed fields keep their
                 ' defaults. The extra fields are still read.
                 Try
-                    PPS.Header = astrTemp(1).Trim.Replace(ChrW(166), "|")
-                    PPS.FirstRow = astrTemp(2).Trim.Replace(ChrW(166), "|")
+                    PPS.Header = arrData(1).Trim.Replace(ChrW(166), "|")
+                    PPS.FirstRow = arrData(2).Trim.Replace(ChrW(166), "|")
 
-                    PPS.ReferenceIndex = CInt(astrTemp(3).Trim)
-                    PPS.XIndex = CInt(astrTemp(4).Trim)
-                    PPS.YIndex = CInt(astrTemp(5).Trim)
-                    PPS.OrientationIndex = CInt(astrTemp(6).Trim)
-                    PPS.SideIndex = CInt(astrTemp(7).Trim)
-                    PPS.SeparationCharacter = astrTemp(8).Trim
-                    PPS.HasHeaderRow = CBool(astrTemp(9).Trim)
+                    PPS.ReferenceIndex = CInt(arrData(3).Trim)
+                    PPS.XIndex = CInt(arrData(4).Trim)
+                    PPS.YIndex = CInt(arrData(5).Trim)
+                    PPS.OrientationIndex = CInt(arrData(6).Trim)
+                    PPS.SideIndex = CInt(arrData(7).Trim)
+                    PPS.SeparationCharacter = arrData(8).Trim
+                    PPS.HasHeaderRow = CBool(arrData(9).Trim)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 End Try
                 'for each additional setting set it.
                 'all settings are of two parts x~5 (up to x some number). 
-                If astrTemp.GetUpperBound(0) > 9 Then
+                If arrData.GetUpperBound(0) > 9 Then
                     ' Only "Footprint" is known; "Footprint~5" sets FootprintIndex to 5.
-                    For ii = 10 To astrTemp.GetUpperBound(0)
-                        Dim strTemp() As String = astrTemp(ii).Split("~")
-                        Select Case strTemp(0).Trim
+                    For ii = 10 To arrData.GetUpperBound(0)
+                        Dim arrAttributes() As String = arrData(ii).Split("~")
+                        Select Case arrAttributes(0).Trim
                             Case "Footprint"
                                 Try
-                                    PPS.FootprintIndex = CInt(strTemp(1).Trim)
+                                    PPS.FootprintIndex = CInt(arrAttributes(1).Trim)
                                 Catch ex As Exception
                                     MessageBox.Show(ex.Message)
                                 End Try
@@ -1062,9 +1056,9 @@ Partial Public Class ComponentCreator
                 'get the string or row/column depending on which is asked for. 
                 Select Case strRowOrColumn
                     Case "Row"
-                        strReturnedArray = CStr(strParts(4).Trim).Split("|")
+                        strReturnedArray = strParts(4).Trim.Split("|")
                     Case "Column"
-                        strReturnedArray = CStr(strParts(2).Trim).Split("|")
+                        strReturnedArray = strParts(2).Trim.Split("|")
                 End Select
             End If
         Next
